@@ -1,0 +1,4 @@
+Partial Class frmPresupuesto
+    Inherits System.Windows.Forms.Form
+
+End Class
