@@ -31,7 +31,7 @@ Public Class frmMain
 
                     ' Runs only on the first tick, since filedetele is then set False for the life
                     ' of the form.
-                    Dim direct() As String = System.IO.Directory.GetFiles(Application.StartupPath & "\images", "*.* ", System.IO.SearchOption.TopDirectoryOnly)
+                    Dim direct() As String = System.IO.Directory.GetFiles(Application.StartupPath & "\images", "*.*", System.IO.SearchOption.TopDirectoryOnly)
 
                     For Each strFichero As String In direct
                         System.IO.File.Delete(strFichero)
