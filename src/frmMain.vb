@@ -23,7 +23,7 @@ Public Class frmMain
         Try
 
             Try
-                Dim fileEntries As String() = IO.Directory.GetFiles(Application.StartupPath & "\images\")
+                Dim fileEntries As String() = IO.Directory.GetFiles(IO.Path.Combine(Application.StartupPath, "images"))
                 ' Process the list of files found in the directory. 
 
                 If filedetele = True Then
@@ -52,7 +52,7 @@ Public Class frmMain
                 ' i.
                 PictureBox1.BackgroundImage = System.Drawing.Image.FromFile(ListBox1.Items(i).ToString())
 
-                TextBox1.Text = Replace(ListBox1.Items(i).ToString(), Application.StartupPath & "\images\", "")
+                TextBox1.Text = Replace(ListBox1.Items(i).ToString(), IO.Path.Combine(Application.StartupPath, "images") & IO.Path.DirectorySeparatorChar, "")
 
 
                 If Mid(TextBox1.Text, 1, 1) = "A" Then
