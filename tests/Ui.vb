@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Reflection
+
+' Drives the program's windows from a test as a user would: clicks, typed text and answers to the
+' windows that open while an action runs.
+Friend Module Ui
+
+    ''' <summary>
+    ''' Runs act; each window that opens meanwhile is handed, in turn, to the next handler (later
+    ''' windows are closed). Returns the titles of the windows that opened, in order.
+    ''' </summary>
+    Function Run(act As Action, ParamArray handlers As Action(Of Form)()) As List(Of String)
+        Dim titles As New List(Of String)
+        Dim known As New HashSet(Of Form)(OpenWindows())
+        Dim watch As New Timer With {.Interval = 50}
+        AddHandler watch.Tick, Sub()
+                                   Dim now = OpenWindows()
+                                   For Each w In now.Where(Function(f) Not known.Contains(f))
+                                       titles.Add(w.Text)
+                                       Dim handler As Action(Of Form) = If(titles.Count <= handlers.Length, handlers(titles.Count - 1), Sub(f) f.Close())
+                                       w.BeginInvoke(handler, w)
+                                   Next
+                                   known = New HashSet(Of Form)(now)
+                               End Sub
+        watch.Start()
+        Try
+            act()
+        Finally
+            watch.Dispose()
+        End Try
+        Return titles
+    End Function
+
+    Private Function OpenWindows() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
+    End Function
+
+    ''' <summary>Clicks a control as the mouse would, through its Click event.</summary>
+    Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Presses the button of a message box whose text is given ("Yes", "No").</summary>
+    Sub Answer(box As Form, button As String)
+        box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+    End Sub
+
+    ''' <summary>Lets the program's timers and messages run until the condition holds.</summary>
+    Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 15) As Boolean
+        Dim deadline = Date.Now.AddSeconds(seconds)
+        Do Until condition()
+            If Date.Now > deadline Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Disposes the windows a test left open, the program's default instances among them, so that
+    ''' none is left to the finalizer (which fails under Mono).
+    ''' </summary>
+    Sub DisposeWindows()
+        For Each w In Application.OpenForms.Cast(Of Form)().ToList()
+            w.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>An empty folder beside the program (images, the Drive stand-in's folders).</summary>
+    Function CleanFolder(ParamArray parts As String()) As String
+        Dim dir = Path.Combine({Application.StartupPath}.Concat(parts).ToArray())
+        If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
+End Module
