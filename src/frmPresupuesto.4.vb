@@ -406,7 +406,7 @@ Partial Public Class frmPresupuesto
 
     End Sub
 
-    Private Sub frmPresupuesto_Load(sender As Object, e As EventArgs)
+    Private Sub frmPresupuesto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadData(sender, e)
     End Sub
 

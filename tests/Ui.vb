@@ -35,6 +35,10 @@ Friend Module Ui
         Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
     End Function
 
+    Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
     ''' <summary>Clicks a control as the mouse would, through its Click event.</summary>
     Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

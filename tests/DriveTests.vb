@@ -1,0 +1,47 @@
+Imports System.IO
+Imports Wellaro
+
+Public Class DriveTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DisposeWindows()
+    End Sub
+
+    <Fact>
+    Public Sub Upload_PutsTheFileChosenWithBuscarArchivoIntoDrive()
+        Dim drive = CleanFolder("GoogleDrive", "root")
+        Dim chosen = Path.Combine(CleanFolder("subir"), "anuncio.png")
+        File.WriteAllBytes(chosen, {1, 2, 3, 4})
+        Using screen As New frmGoogleDrive
+            screen.Show()
+            Run(Sub() screen.btnBrowse.PerformClick(),
+                Sub(picker)
+                    Descendants(picker).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = chosen
+                    Descendants(picker).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                End Sub)
+            Dim titles = Run(Sub() screen.btnGoogle.PerformClick())
+
+            Assert.Equal(chosen, screen.filePath.Text)
+            Assert.Single(titles)
+            Assert.Equal({1, 2, 3, 4}, File.ReadAllBytes(Directory.GetFiles(drive).Single()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Download_FetchesEveryFileOfTheDriveFolderIntoImages()
+        Dim drive = CleanFolder("GoogleDrive", "YOUR_FOLDER_ID")
+        Dim images = CleanFolder("images")
+        File.WriteAllText(Path.Combine(drive, "A_uno.png"), "uno")
+        File.WriteAllText(Path.Combine(drive, "dos.jpg"), "dos")
+        Using screen As New frmGoogleDrive
+            screen.Show()
+            screen.btndownload.PerformClick()
+
+            Assert.True(WaitFor(Function() Directory.GetFiles(images).Length = 2))
+            Assert.Equal("uno", File.ReadAllText(Path.Combine(images, "A_uno.png")))
+            Assert.Equal("dos", File.ReadAllText(Path.Combine(images, "dos.jpg")))
+        End Using
+    End Sub
+
+End Class
