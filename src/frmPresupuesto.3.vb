@@ -145,8 +145,8 @@ Partial Public Class frmPresupuesto
     Private Sub picExit_Click_1(sender As Object, e As EventArgs) Handles picExit.Click
         ' The form closes only on Yes. No leaves every entered value in place.
         If MsgBox("Desea salir del Presupuesto?", MsgBoxStyle.YesNo, "Terminar Presupuesto?") = MsgBoxResult.Yes Then
-            Me.Dispose()
             Me.Close()
+            Me.Dispose()
         End If
     End Sub
 

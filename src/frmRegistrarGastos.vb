@@ -10,8 +10,8 @@ Public Class frmRegistrarGastos
     Private Loaded As Boolean = False
 
     Private Sub picExit_Click(sender As Object, e As EventArgs) Handles picExit.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     ''' <summary>
