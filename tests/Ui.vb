@@ -11,6 +11,7 @@ Friend Module Ui
     ''' </summary>
     Function Run(act As Action, ParamArray handlers As Action(Of Form)()) As List(Of String)
         Dim titles As New List(Of String)
+        Dim failure As Exception = Nothing
         Dim known As New HashSet(Of Form)(OpenWindows())
         Dim watch As New Timer With {.Interval = 50}
         AddHandler watch.Tick, Sub()
@@ -18,7 +19,15 @@ Friend Module Ui
                                    For Each w In now.Where(Function(f) Not known.Contains(f))
                                        titles.Add(w.Text)
                                        Dim handler As Action(Of Form) = If(titles.Count <= handlers.Length, handlers(titles.Count - 1), Sub(f) f.Close())
-                                       w.BeginInvoke(handler, w)
+                                       ' A failing handler closes its window, so that the test ends and reports it.
+                                       w.BeginInvoke(New Action(Sub()
+                                                                    Try
+                                                                        handler(w)
+                                                                    Catch ex As Exception
+                                                                        failure = If(failure, ex)
+                                                                        w.Close()
+                                                                    End Try
+                                                                End Sub))
                                    Next
                                    known = New HashSet(Of Form)(now)
                                End Sub
@@ -28,6 +37,7 @@ Friend Module Ui
         Finally
             watch.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New Exception("A window's handler failed", failure)
         Return titles
     End Function
 
@@ -42,6 +52,11 @@ Friend Module Ui
     ''' <summary>Clicks a control as the mouse would, through its Click event.</summary>
     Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Presses a key on a control, through its KeyDown event.</summary>
+    Sub Press(c As Control, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
     End Sub
 
     ''' <summary>Presses the button of a message box whose text is given ("Yes", "No").</summary>
