@@ -50,4 +50,104 @@ Public Class BudgetTests
         Assert.Equal(12L, Scalar("SELECT COUNT(*) FROM PresupuestoSummaryCategory"))
     End Sub
 
+    <Fact>
+    Public Sub Income_NotNumericIsResetToZero_ZeroKeepsTheBudgetClosed_AndOverspendingWarns()
+        Dim seen As New List(Of String)
+        Using screen As New frmPresupuesto
+            Dim titles = Run(Sub() screen.ShowDialog(),
+                             Sub(w)
+                                 screen.txtIngreso.Select()
+                                 screen.txtIngreso.Text = "mil"
+                                 screen.btnActualizar.Select()
+                                 seen.Add(screen.txtIngreso.Text)
+                                 screen.btnActualizar.PerformClick()
+                                 seen.Add(screen.pnlPresup.Visible.ToString())
+                                 screen.txtIngreso.Text = "100"
+                                 screen.btnActualizar.PerformClick()
+                                 Enter(screen.txtCaridadDiesmo, "150")
+                                 seen.Add(screen.txtRemanente.Text)
+                                 screen.Close()
+                             End Sub)
+
+            Assert.Equal({"Crear Presupuesto", "Error: Valor Invalido", "Error: Ingreso Invalido", "Error: Presupuesto Invalido"}, titles)
+        End Using
+        Assert.Equal({"$0.00", "False", "($50.00)"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub EnterAndArrows_MoveThroughTheFieldsInOrder_AndWrapThroughTheIncome()
+        Dim path As New List(Of String)
+        Using screen As New frmPresupuesto
+            Run(Sub() screen.ShowDialog(),
+                Sub(w)
+                    screen.txtIngreso.Text = "1000"
+                    screen.btnActualizar.PerformClick()
+                    Dim focused = Function() Descendants(screen).OfType(Of TextBox)().Single(Function(t) t.Focused)
+                    screen.txtCaridadCaridad.Select()
+                    For Each key In {Keys.Enter, Keys.Down, Keys.Right, Keys.Up, Keys.Left}
+                        Press(focused(), key)
+                        path.Add(focused().Name)
+                    Next
+                    For Each start In {screen.txtComidaOtro, screen.txtPersonalOtro}
+                        start.Select()
+                        Press(start, Keys.Enter)
+                        path.Add(focused().Name)
+                    Next
+                    For Each key In {Keys.Up, Keys.Up, Keys.Enter}
+                        Press(focused(), key)
+                        path.Add(focused().Name)
+                    Next
+                    screen.Close()
+                End Sub)
+        End Using
+        Assert.Equal({"txtCaridadDiesmo", "txtCaridadOtros", "txtAhorroFondoEmergencia", "txtCaridadOtros", "txtCaridadDiesmo",
+                      "txtUtilidadElectricidad", "txtIngreso", "txtPersonalOtro", "txtPersonalMascota", "txtPersonalOtro"}, path)
+    End Sub
+
+    <Fact>
+    Public Sub Reopen_LoadsTheSavedMonth_AndSaveUpdatesItWithRemaindersFromTheExpenses()
+        SaveBudget(ThisMonth, 2000, (2, 100), (11, 500))
+        Exec("INSERT INTO Gastos (MonthYear, CategoryID, SubCategoryID, Fecha, Descripcion, Gasto) VALUES (@p0, 3, 11, '12/1/2026', 'Alquiler', 120)", ThisMonth)
+        Dim loaded As New List(Of String)
+        Using main As New frmMain
+            Dim titles = Run(Sub() Click(main.picPresupuesto),
+                             Sub(w)
+                                 Dim screen = CType(w, frmPresupuesto)
+                                 loaded.AddRange({screen.pnlPresup.Visible.ToString(), screen.txtIngreso.Text, screen.txtCaridadDiesmo.Text, screen.txtCasaAlquiler.Text, screen.txtCasaTotal.Text, screen.txtRemanente.Text})
+                                 Enter(screen.txtCasaAlquiler, "600")
+                                 Click(screen.picSave)
+                                 screen.Close()
+                             End Sub,
+                             Sub(w) Answer(w, "Yes"),
+                             Sub(w) w.Close())
+
+            Assert.Equal({"Crear Presupuesto", "Confirmar: Desea Continuar?", "Informacion: Exito Presupuesto Creado"}, titles)
+        End Using
+        Assert.Equal({"True", "$2,000.00", "100", "500", "500", "$1,400.00"}, loaded)
+        Assert.Equal(600D, CDec(Scalar("SELECT Presupuestado FROM PresupuestoDetail WHERE SubCategoriaID = 11")))
+        Assert.Equal({700D, 1300D}, Query("SELECT PresupuestoTotal, IngresoRemanente FROM PresupuestoSummary").Rows(0).ItemArray.Select(Function(v) CDec(v)))
+        Assert.Equal({"1:100:100", "3:600:480"}, Query("SELECT CategoryID, Presupuesto, Remanente FROM PresupuestoSummaryCategory WHERE Presupuesto > 0 ORDER BY 1").Rows.Cast(Of DataRow)().Select(Function(r) String.Join(":", r.ItemArray)))
+    End Sub
+
+    <Fact>
+    Public Sub Leaving_AsksFirst_NoStaysAndYesCloses()
+        Dim stayed As Boolean
+        Dim screen As frmPresupuesto = Nothing
+        Using main As New frmMain
+            Dim titles = Run(Sub() Click(main.picPresupuesto),
+                             Sub(w)
+                                 screen = CType(w, frmPresupuesto)
+                                 Click(screen.picExit)
+                                 stayed = screen.Visible
+                                 Click(screen.picExit)
+                             End Sub,
+                             Sub(w) Answer(w, "No"),
+                             Sub(w) Answer(w, "Yes"))
+
+            Assert.Equal({"Crear Presupuesto", "Terminar Presupuesto?", "Terminar Presupuesto?"}, titles)
+        End Using
+        Assert.True(stayed)
+        Assert.True(screen.IsDisposed)
+    End Sub
+
 End Class

@@ -51,12 +51,17 @@ Friend Module Ui
 
     ''' <summary>Clicks a control as the mouse would, through its Click event.</summary>
     Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises a control's event through its On... method, as the control does.</summary>
+    Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>Presses a key on a control, through its KeyDown event.</summary>
     Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+        Raise(c, "OnKeyDown", New KeyEventArgs(key))
     End Sub
 
     ''' <summary>Presses the button of a message box whose text is given ("Yes", "No").</summary>
