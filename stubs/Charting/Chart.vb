@@ -154,6 +154,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Dim plot As New Rectangle(4, top + 4, CInt(Width * 0.6) - 8, Height - top - 8)
             Dim total = s.Points.Sum(Function(p) Math.Max(p.YValue, 0))
             Dim largest = s.Points.Select(Function(p) p.YValue).DefaultIfEmpty(0).Max()
+            Dim legendFont = If(Legends.Select(Function(l) l.Font).FirstOrDefault(), Font)
             Dim angle As Single = 0
             For i = 0 To s.Points.Count - 1
                 Dim p = s.Points(i)
@@ -169,9 +170,9 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                         g.FillRectangle(b, plot.X + i * w + 2, plot.Bottom - h, Math.Max(w - 4, 1), h)
                     End If
                     Dim share = If(total > 0, " (" & Format(Math.Max(p.YValue, 0) / total, "0%") & ")", "")
-                    Dim rowHeight = CInt(Font.GetHeight(g)) + 4
+                    Dim rowHeight = CInt(legendFont.GetHeight(g)) + 4
                     g.FillRectangle(b, plot.Right + 12, plot.Y + i * rowHeight, rowHeight - 4, rowHeight - 4)
-                    g.DrawString(p.AxisLabel & share, Font, Brushes.Black, plot.Right + 12 + rowHeight, plot.Y + i * rowHeight)
+                    g.DrawString(p.AxisLabel & share, legendFont, Brushes.Black, plot.Right + 12 + rowHeight, plot.Y + i * rowHeight)
                 End Using
             Next
         End Sub
