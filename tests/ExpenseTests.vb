@@ -23,6 +23,11 @@ Public Class ExpenseTests
         Return screen.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Descripcion").Value) & ":" & CStr(r.Cells("Gasto").Value)).ToArray()
     End Function
 
+    ''' <summary>Picks a month key from a screen's month list, as the user does.</summary>
+    Private Shared Sub PickMonth(months As ComboBox, key As String)
+        months.SelectedIndex = months.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(m) m("MonthYear").ToString() = key)
+    End Sub
+
     ''' <summary>Opens Registrar Gastos from the main window and runs the steps on it.</summary>
     Private Shared Function OnExpenses(steps As Action(Of frmRegistrarGastos), ParamArray dialogs As Action(Of Form)()) As List(Of String)
         Using main As New frmMain
@@ -90,7 +95,7 @@ Public Class ExpenseTests
         Dim seen As New List(Of String)
         OnExpenses(Sub(screen)
                        seen.AddRange(Grid(screen))
-                       screen.cbMes.SelectedIndex = screen.cbMes.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(m) m("MonthYear").ToString() = "20243")
+                       PickMonth(screen.cbMes, "20243")
                        seen.Add(screen.lblGastosDe.Text)
                        seen.AddRange(Grid(screen))
                    End Sub)
@@ -159,7 +164,7 @@ Public Class ExpenseTests
                                      {report.lblGastosDe.Text, report.lblIngreso.Text, report.lblPresupuesto.Text, report.lblGasto.Text,
                                       report.progBar_Ingreso.Value & "/" & report.progBar_Presupuesto.Value & "/" & report.progBar_Gasto.Value}))
                                  read()
-                                 report.cbMes.SelectedIndex = report.cbMes.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(m) m("MonthYear").ToString() = "20243")
+                                 PickMonth(report.cbMes, "20243")
                                  read()
                                  report.Close()
                              End Sub)

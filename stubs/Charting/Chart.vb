@@ -155,6 +155,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Dim total = s.Points.Sum(Function(p) Math.Max(p.YValue, 0))
             Dim largest = s.Points.Select(Function(p) p.YValue).DefaultIfEmpty(0).Max()
             Dim legendFont = If(Legends.Select(Function(l) l.Font).FirstOrDefault(), Font)
+            Dim rowHeight = CInt(legendFont.GetHeight(g)) + 4
             Dim angle As Single = 0
             For i = 0 To s.Points.Count - 1
                 Dim p = s.Points(i)
@@ -164,13 +165,12 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                         Dim sweep = If(total > 0, CSng(360 * Math.Max(p.YValue, 0) / total), 0)
                         g.FillPie(b, plot.X, plot.Y, side, side, angle, sweep)
                         angle += sweep
-                    ElseIf largest > 0 AndAlso s.Points.Count > 0 Then
+                    ElseIf largest > 0 Then
                         Dim w = plot.Width \ s.Points.Count
                         Dim h = CInt(plot.Height * Math.Max(p.YValue, 0) / largest)
                         g.FillRectangle(b, plot.X + i * w + 2, plot.Bottom - h, Math.Max(w - 4, 1), h)
                     End If
                     Dim share = If(total > 0, " (" & Format(Math.Max(p.YValue, 0) / total, "0%") & ")", "")
-                    Dim rowHeight = CInt(legendFont.GetHeight(g)) + 4
                     g.FillRectangle(b, plot.Right + 12, plot.Y + i * rowHeight, rowHeight - 4, rowHeight - 4)
                     g.DrawString(p.AxisLabel & share, legendFont, Brushes.Black, plot.Right + 12 + rowHeight, plot.Y + i * rowHeight)
                 End Using
