@@ -4,6 +4,8 @@ Imports System.Reflection
 ' Drives the program's windows from a test as a user would: clicks, typed text and answers to the
 ' windows that open while an action runs.
 Friend Module Ui
+    ' Every window a test saw open: closed dialogs leave OpenForms without being disposed.
+    Private ReadOnly Seen As New List(Of Form)
 
     ''' <summary>
     ''' Runs act; each window that opens meanwhile is handed, in turn, to the next handler (later
@@ -18,6 +20,7 @@ Friend Module Ui
                                    Dim now = OpenWindows()
                                    For Each w In now.Where(Function(f) Not known.Contains(f))
                                        titles.Add(w.Text)
+                                       Seen.Add(w)
                                        Dim handler As Action(Of Form) = If(titles.Count <= handlers.Length, handlers(titles.Count - 1), Sub(f) f.Close())
                                        ' A failing handler closes its window, so that the test ends and reports it.
                                        w.BeginInvoke(New Action(Sub()
@@ -85,9 +88,10 @@ Friend Module Ui
     ''' none is left to the finalizer (which fails under Mono).
     ''' </summary>
     Sub DisposeWindows()
-        For Each w In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each w In Application.OpenForms.Cast(Of Form)().Concat(Seen).ToList()
             w.Dispose()
         Next
+        Seen.Clear()
     End Sub
 
     ''' <summary>An empty folder beside the program (images, the Drive stand-in's folders).</summary>
