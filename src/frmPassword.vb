@@ -9,6 +9,7 @@ Public Class frmPassword
             Me.Hide()
             frmGoogleDrive.ShowDialog()
             Me.Close()
+            Me.Dispose()
         Else
             MsgBox("La contraseña no es correcta", MsgBoxStyle.Critical, "Error: Acceso Denegado")
             txtPassword.Select()
