@@ -38,16 +38,14 @@ Public Class MainWindowTests
                                  box = CType(w, frmPassword)
                                  box.txtPassword.Text = "no-es-la-clave"
                                  box.btnEntrar.PerformClick()
-                             End Sub,
-                             Sub(w)
-                                 w.Close()
                                  box.txtPassword.Text = password
-                                 box.BeginInvoke(New Action(AddressOf box.btnEntrar.PerformClick))
+                                 box.btnEntrar.PerformClick()
                              End Sub,
+                             Sub(w) w.Close(),
                              Sub(w) w.Close())
 
             Assert.Equal({"Administracion", "Error: Acceso Denegado", "frmGoogleDrive"}, titles)
-            Assert.False(box.Visible)
+            Assert.True(box.IsDisposed)
         End Using
     End Sub
 
