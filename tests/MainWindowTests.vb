@@ -40,9 +40,7 @@ Public Class MainWindowTests
                                  box.btnEntrar.PerformClick()
                                  box.txtPassword.Text = password
                                  box.btnEntrar.PerformClick()
-                             End Sub,
-                             Sub(w) w.Close(),
-                             Sub(w) w.Close())
+                             End Sub)
 
             Assert.Equal({"Administracion", "Error: Acceso Denegado", "frmGoogleDrive"}, titles)
             Assert.True(box.IsDisposed)
