@@ -35,10 +35,10 @@ Partial Public Class frmPresupuesto
                 Txt.BackColor = Color.White
             Catch ex As Exception
 
-                ' An unconvertible entry, such as an empty one, adds nothing to the total.
-                ' Whichever entry failed, the field reset to zero currency is always Txt.
+                ' An unconvertible entry, such as an empty one, adds nothing to the total and is
+                ' reset to zero currency; Txt is reset only when it is the one that failed.
                 txtUtilidadTotal.Text = CDec(txtUtilidadTotal.Text) + 0D
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(ctrl(i).Text) Then Txt.Text = FormatCurrency(0.0) Else ctrl(i).Text = FormatCurrency(0.0)
 
             End Try
 
@@ -91,7 +91,7 @@ Partial Public Class frmPresupuesto
             Catch ex As Exception
 
                 txtTransportTotal.Text = CDec(txtTransportTotal.Text) + 0D
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(ctrl(i).Text) Then Txt.Text = FormatCurrency(0.0) Else ctrl(i).Text = FormatCurrency(0.0)
 
             End Try
 
@@ -138,7 +138,7 @@ Partial Public Class frmPresupuesto
             Catch ex As Exception
 
                 txtRopaTotal.Text = CDec(txtRopaTotal.Text) + 0D
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(ctrl(i).Text) Then Txt.Text = FormatCurrency(0.0) Else ctrl(i).Text = FormatCurrency(0.0)
 
             End Try
 
@@ -185,7 +185,7 @@ Partial Public Class frmPresupuesto
             Catch ex As Exception
 
                 txtSaludTotal.Text = CDec(txtSaludTotal.Text) + 0D
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(ctrl(i).Text) Then Txt.Text = FormatCurrency(0.0) Else ctrl(i).Text = FormatCurrency(0.0)
 
             End Try
 
@@ -232,7 +232,7 @@ Partial Public Class frmPresupuesto
             Catch ex As Exception
 
                 txtSeguroTotal.Text = CDec(txtSeguroTotal.Text) + 0D
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(ctrl(i).Text) Then Txt.Text = FormatCurrency(0.0) Else ctrl(i).Text = FormatCurrency(0.0)
 
             End Try
 
@@ -279,7 +279,7 @@ Partial Public Class frmPresupuesto
             Catch ex As Exception
 
                 txtTarjetaTotal.Text = CDec(txtTarjetaTotal.Text) + 0D
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(ctrl(i).Text) Then Txt.Text = FormatCurrency(0.0) Else ctrl(i).Text = FormatCurrency(0.0)
 
             End Try
 
@@ -326,7 +326,7 @@ Partial Public Class frmPresupuesto
             Catch ex As Exception
 
                 txtEducacionTotal.Text = CDec(txtEducacionTotal.Text) + 0D
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(ctrl(i).Text) Then Txt.Text = FormatCurrency(0.0) Else ctrl(i).Text = FormatCurrency(0.0)
 
             End Try
 

@@ -29,9 +29,10 @@ Partial Public Class frmPresupuesto
                 Txt.Text = FormatCurrency(Txt.Text)
                 Txt.BackColor = Color.White
             Catch ex As Exception
-                ' A box that CDec cannot read adds nothing, and the total keeps its value so far.
+                ' A box that CDec cannot read adds nothing and is reset to zero, and the total
+                ' keeps its value so far.
                 txtPersonalTotal.Text = CDec(txtPersonalTotal.Text) + 0
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(TxtBox(i).Text) Then Txt.Text = FormatCurrency(0.0) Else TxtBox(i).Text = FormatCurrency(0.0)
             End Try
         Next i
 

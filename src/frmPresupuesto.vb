@@ -40,7 +40,8 @@ Partial Public Class frmPresupuesto
 
     ''' <summary>
     ''' Recomputes the giving total from its three boxes, then the budgeted sum, the remainder and
-    ''' the chart. Txt is the box that was edited; only it is reformatted and turned white.
+    ''' the chart. Txt is the box that was edited; it is reformatted and turned white, and a box that
+    ''' cannot be read is reset to zero.
     ''' </summary>
     Private Sub Sum_Caridad(ByRef Txt As TextBox)
         Dim i As Integer
@@ -55,10 +56,10 @@ Partial Public Class frmPresupuesto
                 Txt.Text = FormatCurrency(Txt.Text)
                 Txt.BackColor = Color.White
             Catch ex As Exception
-                ' A box that CDec cannot read counts as zero: boxes holding 100, 50 and blank give
-                ' a total of 150.
+                ' A box that CDec cannot read counts as zero and is reset to zero: boxes holding
+                ' 100, 50 and blank give a total of 150.
                 txtCaridadTotal.Text = FormatCurrency(CDec(txtCaridadTotal.Text) + Decimal.Zero)
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(Control(i).Text) Then Txt.Text = FormatCurrency(0.0) Else Control(i).Text = FormatCurrency(0.0)
             End Try
 
         Next
@@ -90,7 +91,7 @@ Partial Public Class frmPresupuesto
                 Txt.BackColor = Color.White
             Catch ex As Exception
                 txtAhorroTotal.Text = CDec(txtAhorroTotal.Text) + Decimal.Zero
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(Control(i).Text) Then Txt.Text = FormatCurrency(0.0) Else Control(i).Text = FormatCurrency(0.0)
             End Try
 
         Next
@@ -118,7 +119,7 @@ Partial Public Class frmPresupuesto
                 Txt.BackColor = Color.White
             Catch ex As Exception
                 txtCasaTotal.Text = CDec(txtCasaTotal.Text) + Decimal.Zero
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(Control(i).Text) Then Txt.Text = FormatCurrency(0.0) Else Control(i).Text = FormatCurrency(0.0)
             End Try
         Next
 
@@ -144,7 +145,7 @@ Partial Public Class frmPresupuesto
                 Txt.BackColor = Color.White
             Catch ex As Exception
                 txtComidaTotal.Text = CDec(txtComidaTotal.Text) + Decimal.Zero
-                Txt.Text = FormatCurrency(0.0)
+                If IsNumeric(Control(i).Text) Then Txt.Text = FormatCurrency(0.0) Else Control(i).Text = FormatCurrency(0.0)
             End Try
         Next
 
