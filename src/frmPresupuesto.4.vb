@@ -97,12 +97,13 @@ Partial Public Class frmPresupuesto
     ''' rows.
     ''' </summary>
     Private Sub InsertData()
-        ' No transaction wraps these statements. Rows written before a failure stay in the
-        ' database.
+        ' One transaction wraps these statements. A failure leaves none of the rows in the
+        ' database, since closing the connection rolls back what was not committed.
+        Dim objInsertConnection As New SqlConnection
         Try
-            Dim objInsertConnection As New SqlConnection
             objInsertConnection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             objInsertConnection.Open()
+            Dim objTransaction As SqlTransaction = objInsertConnection.BeginTransaction()
             Dim strSQLSummary As String = "INSERT INTO PRESUPUESTOSUMMARY VALUES (" & _
                 "'" & CStr(Year(Today)) & CStr(Month(Today)) & "'," & _
                 CDec(Me.txtIngreso.Text) & "," & _
@@ -110,7 +111,7 @@ Partial Public Class frmPresupuesto
                 CDec(Me.txtRemanente.Text) & ")"
 
 
-            Dim SQLInsertIngreso As New SqlCommand(strSQLSummary, objInsertConnection)
+            Dim SQLInsertIngreso As New SqlCommand(strSQLSummary, objInsertConnection, objTransaction)
             SQLInsertIngreso.ExecuteNonQuery()
 
             ' IDs are assigned by position: the first group box found in pnlPresup is category 12,
@@ -129,7 +130,7 @@ Partial Public Class frmPresupuesto
                            SubCategoriaID & "," & _
                              "@Presupuestado)"
 
-                            SQLInsertIngreso = New SqlCommand(strSQLSummary, objInsertConnection)
+                            SQLInsertIngreso = New SqlCommand(strSQLSummary, objInsertConnection, objTransaction)
                             SQLInsertIngreso.Parameters.AddWithValue("@Presupuestado", CDec(txtbox.text))
                             SQLInsertIngreso.ExecuteNonQuery()
                             SubCategoriaID -= 1
@@ -158,16 +159,19 @@ Partial Public Class frmPresupuesto
                 If CategoriaID = 10 Then strTotal = Me.txtTarjetaTotal.Text
                 If CategoriaID = 11 Then strTotal = Me.txtEducacionTotal.Text
                 If CategoriaID = 12 Then strTotal = Me.txtPersonalTotal.Text
-                SQLInsertIngreso = New SqlCommand(strSQLSummary, objInsertConnection)
+                SQLInsertIngreso = New SqlCommand(strSQLSummary, objInsertConnection, objTransaction)
                 SQLInsertIngreso.Parameters.AddWithValue("@Total", CDec(strTotal))
                 SQLInsertIngreso.ExecuteNonQuery()
             Next
+            objTransaction.Commit()
 
             MsgBox("Su presupuesto fue creado exitosamente", MsgBoxStyle.Information, "Exito: Presupuesto Creado")
 
         Catch ex As Exception
             MsgBox(ex.ToString)
             MsgBox("Hubo un problema creando su presupuesto", MsgBoxStyle.Critical, "Error: Hubo un problema")
+        Finally
+            objInsertConnection.Close()
         End Try
 
     End Sub
@@ -177,17 +181,19 @@ Partial Public Class frmPresupuesto
     ''' each category's remainder.
     ''' </summary>
     Private Sub UpdateData()
+        ' As in InsertData, one transaction wraps the updates, so a failure changes no row.
+        Dim objUpdateConnection As New SqlConnection
         Try
-            Dim objUpdateConnection As New SqlConnection
             objUpdateConnection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             objUpdateConnection.Open()
+            Dim objTransaction As SqlTransaction = objUpdateConnection.BeginTransaction()
             Dim strSQLSummary As String = "UPDATE PRESUPUESTOSUMMARY SET INGRESOMENSUAL =  " & CDec(Me.txtIngreso.Text) & ", " & _
                                                                          "PRESUPUESTOTOTAL = " & CDec(Me.txtPresupuestado.Text) & ", " & _
                                                                          "INGRESOREMANENTE = " & CDec(Me.txtRemanente.Text) & " " & _
                                                                          "WHERE MonthYear = '" & CStr(Year(Today)) & CStr(Month(Today)) & "'"
 
 
-            Dim SQLUpdateIngreso As New SqlCommand(strSQLSummary, objUpdateConnection)
+            Dim SQLUpdateIngreso As New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
             SQLUpdateIngreso.ExecuteNonQuery()
 
             Dim CategoriaID As Integer = 12
@@ -207,7 +213,7 @@ Partial Public Class frmPresupuesto
                                                                              "WHERE MonthYear = '" & CStr(Year(Today)) & CStr(Month(Today)) & "'" & _
                                                                              " and CategoriaID =" & CategoriaID & _
                                                                              " and subCategoriaID =" & SubCategoriaID
-                            SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection)
+                            SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
                             SQLUpdateIngreso.Parameters.AddWithValue("@Presupuestado", CDec(strTextvalue))
                             SQLUpdateIngreso.ExecuteNonQuery()
                             SubCategoriaID -= 1
@@ -237,7 +243,7 @@ Partial Public Class frmPresupuesto
                 If CategoriaID = 10 Then strTotal = Replace(txtTarjetaTotal.Text, ",", "")
                 If CategoriaID = 11 Then strTotal = Replace(txtEducacionTotal.Text, ",", "")
                 If CategoriaID = 12 Then strTotal = Replace(txtPersonalTotal.Text, ",", "")
-                SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection)
+                SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
                 SQLUpdateIngreso.Parameters.AddWithValue("@Total", CDec(strTotal))
                 SQLUpdateIngreso.ExecuteNonQuery()
             Next
@@ -255,13 +261,16 @@ Partial Public Class frmPresupuesto
                             " CategoryID ) as STGastos " & _
                             " on  PSC.MonthYear" & vbTab & "= STGastos.MonthYear and PSC.CategoryID = STGastos.CategoryID" & _
                             " Where PSC.MonthYear = '" & CStr(Year(Today)) & CStr(Month(Today)) & "'"
-            SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection)
+            SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
             SQLUpdateIngreso.ExecuteNonQuery()
+            objTransaction.Commit()
             MsgBox("Su presupuesto fue actualizado exitosamente", MsgBoxStyle.Information, "Informacion: Exito Presupuesto Creado")
 
         Catch ex As Exception
             MsgBox(ex.ToString)
             MsgBox("Hubo un problema creando su presupuesto", MsgBoxStyle.Critical, "Error: Hubo un problema")
+        Finally
+            objUpdateConnection.Close()
         End Try
 
     End Sub
@@ -269,8 +278,8 @@ Partial Public Class frmPresupuesto
     ''' Loads the current month's summary, detail amounts and category totals into the form.
     ''' </summary>
     Private Sub LoadData(sender As Object, e As EventArgs)
+        Dim objconnection As New SqlConnection
         Try
-            Dim objconnection As New SqlConnection
             objconnection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             objconnection.Open()
             Dim strSQL As String = "SELECT IngresoMensual, PresupuestoTotal, IngresoRemanente" & _
@@ -357,6 +366,8 @@ Partial Public Class frmPresupuesto
         Catch ex As Exception
             MsgBox(ex.ToString)
             MsgBox("Hubo un problema cargando su data de presupuesto", MsgBoxStyle.Critical, "Error: Datos no encontrados")
+        Finally
+            objconnection.Close()
         End Try
     End Sub
 
@@ -365,8 +376,8 @@ Partial Public Class frmPresupuesto
     ''' update.
     ''' </summary>
     Private Sub picSave_Click(sender As Object, e As EventArgs) Handles picSave.Click
+        Dim objconnection As New SqlConnection
         Try
-            Dim objconnection As New SqlConnection
             objconnection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             objconnection.Open()
             Dim strSQLcheckData = "SELECT * FROM PRESUPUESTODETAIL WHERE MONTHYEAR = ('" & CStr(Year(Today)) & CStr(Month(Today)) & "')"
@@ -400,6 +411,8 @@ Partial Public Class frmPresupuesto
         Catch ex As Exception
             MsgBox(ex.ToString)
             MsgBox("favor contactar el administrador", MsgBoxStyle.Critical, "Error: Falla del Sistema")
+        Finally
+            objconnection.Close()
         End Try
 
 

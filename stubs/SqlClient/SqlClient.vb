@@ -36,19 +36,42 @@ Namespace Global.System.Data.SqlClient
             End If
         End Sub
 
+        ' As in SQL Server, closing a connection rolls back a transaction it did not commit.
         Public Sub Close()
             If Db IsNot Nothing Then Db.Close()
             Db = Nothing
+        End Sub
+
+        Public Function BeginTransaction() As SqlTransaction
+            Return New SqlTransaction(Db.BeginTransaction())
+        End Function
+    End Class
+
+    Public Class SqlTransaction
+        Friend ReadOnly Tx As SqliteTransaction
+
+        Friend Sub New(tx As SqliteTransaction)
+            Me.Tx = tx
+        End Sub
+
+        Public Sub Commit()
+            Tx.Commit()
         End Sub
     End Class
 
     Public Class SqlCommand
         Friend ReadOnly Connection As SqlConnection
         Private ReadOnly Cmd As SqliteCommand
+        Private ReadOnly Transaction As SqlTransaction
 
         Public Sub New(commandText As String, connection As SqlConnection)
             Me.Connection = connection
             Cmd = New SqliteCommand(ToSqlite(commandText))
+        End Sub
+
+        Public Sub New(commandText As String, connection As SqlConnection, transaction As SqlTransaction)
+            Me.New(commandText, connection)
+            Me.Transaction = transaction
         End Sub
 
         ' (a) INSERT into Gastos without a column list leaves out the identity column PID;
@@ -71,6 +94,7 @@ Namespace Global.System.Data.SqlClient
 
         Friend Function Ready() As SqliteCommand
             Cmd.Connection = Connection.Db
+            If Transaction IsNot Nothing Then Cmd.Transaction = Transaction.Tx
             Return Cmd
         End Function
 
