@@ -44,7 +44,7 @@ CREATE TABLE PresupuestoSummaryCategory (
     Remanente NUMERIC
 );
 
--- The grid reads these by position: 0 PID, 3 category, 4 subcategory, 5 amount, 6 description.
+-- The grid reads these by position: 0 PID, 2 date, 3 category, 4 subcategory, 5 amount, 6 description.
 CREATE VIEW vGastosAll AS
 SELECT G.PID, G.MonthYear AS añomes, G.Fecha, C.Category AS Categoria,
        S.SubCategory AS SubCategoria, G.Gasto, G.Descripcion

@@ -4,6 +4,7 @@ Public Class frmGastosEdit
     Public txtCategoria As String
     Public txtSubCategoria As String
     Public PID As String
+    Public Fecha As String
     Public Remanente As String
 
     Private Sub loadCategories(sqlstrcmd As String)
@@ -32,6 +33,7 @@ Public Class frmGastosEdit
     Private Sub picRegistro_Click(sender As Object, e As EventArgs) Handles picRegistro.Click
         'Registrar la Transaccion de Gasto
 
+        Dim connection As New SqlConnection
         Try
 
 
@@ -43,7 +45,6 @@ Public Class frmGastosEdit
 
                 txtDescripcion.Text = Replace(txtDescripcion.Text, "'", "")
 
-                Dim connection As New SqlConnection
                 connection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
                 connection.Open()
 
@@ -60,12 +61,11 @@ Public Class frmGastosEdit
                 Dim rw As DataRow = dt.Rows(0)
                 Dim SubCategID As String = rw.Item(0).ToString
 
-                ' MonthYear is built from today's date, not dtFecha, without zero padding: March
-                ' 2024 gives "20243", November 2024 gives "202411". It must match the key read in
-                ' cbCategoria_SelectedIndexChanged.
-                sqlstrcmd = "Update Gastos set MonthYear ='" & Year(Today) & Month(Today) & "', CategoryID =" & cbCategoria.SelectedIndex + 1 & ", SubCategoryID = " & SubCategID & ", Fecha = @Fecha, Descripcion = @Descripcion, Gasto = @Gasto WHERE PID = @PID"
+                ' MonthYear is left as it is, so the expense stays in the month it was booked under.
+                ' The date goes as a date, so the server reads it the same in every culture.
+                sqlstrcmd = "Update Gastos set CategoryID =" & cbCategoria.SelectedIndex + 1 & ", SubCategoryID = " & SubCategID & ", Fecha = @Fecha, Descripcion = @Descripcion, Gasto = @Gasto WHERE PID = @PID"
                 com = New SqlCommand(sqlstrcmd, connection)
-                com.Parameters.AddWithValue("@Fecha", CStr(dtFecha.Value))
+                com.Parameters.AddWithValue("@Fecha", dtFecha.Value)
                 com.Parameters.AddWithValue("@Descripcion", txtDescripcion.Text)
                 com.Parameters.AddWithValue("@Gasto", CDec(txtCantidad.Text))
                 com.Parameters.AddWithValue("@PID", PID)
@@ -84,10 +84,15 @@ Public Class frmGastosEdit
 
 
             frmRegistrarGastos.frmRegistrarGastos_Load(sender, e)
-        Catch ex As Exception
-            ' Non-numeric amounts land here, since Or evaluates CDec before IsNumeric; so does a
-            ' subcategory with no matching row at Rows(0).
+        Catch ex As InvalidCastException
+            ' Non-numeric amounts land here, since Or evaluates CDec before IsNumeric.
             MsgBox("La cantidad debe ser un numero mayor a $0", vbCritical, "Error: Cantidad Invalilda")
+        Catch ex As Exception
+            ' Any other failure, such as a subcategory with no matching row at Rows(0), shows its
+            ' own message.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error: Hubo un problema")
+        Finally
+            connection.Close()
         End Try
 
         ' The dialog closes on every path, including after an error message.
@@ -102,15 +107,17 @@ Public Class frmGastosEdit
         ' the subcategory must be selected after it.
         cbCategoria.SelectedIndex = cbCategoria.FindStringExact(txtCategoria)
         cbSubCategoria.SelectedIndex = cbSubCategoria.FindStringExact(txtSubCategoria)
+        ' The expense's own date replaces the one loadCategories set.
+        dtFecha.Value = CDate(Fecha)
     End Sub
 
     Private Sub cbCategoria_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbCategoria.SelectedIndexChanged
 
         'Cargar las subcategorias ligadas a la categoria seleccionada
+        Dim connection As New SqlConnection
         Try
 
 
-            Dim connection As New SqlConnection
             connection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             connection.Open()
             Dim sqlstrcmd As String
@@ -140,6 +147,8 @@ Public Class frmGastosEdit
 
         Catch ex As Exception
 
+        Finally
+            connection.Close()
         End Try
     End Sub
 

@@ -84,6 +84,8 @@ Public Class frmRegistrarGastos
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            conn.Close()
         End Try
 
     End Sub
@@ -107,6 +109,8 @@ Public Class frmRegistrarGastos
             cbMes.DisplayMember = "MonthYear"
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            conn.Close()
         End Try
 
 
@@ -145,9 +149,10 @@ Public Class frmRegistrarGastos
 
             ' The current month key is always listed, even before it has any expense. UNION drops
             ' it if Gastos already holds it. Keys are Year and Month joined without padding, so
-            ' March 2024 is "20243" and December 2024 is "202412".
-            loadmonths("Select '" & Year(Today) & Month(Today) & "' as MonthYear union " &
-                "Select Distinct MonthYear From Gastos Order by 1 Desc")
+            ' March 2024 is "20243" and December 2024 is "202412": they are sorted by the year,
+            ' then by the month as a number, newest first.
+            loadmonths("Select MonthYear From (Select '" & Year(Today) & Month(Today) & "' as MonthYear union " &
+                "Select Distinct MonthYear From Gastos) as Months Order by SUBSTRING(MonthYear, 1, 4) Desc, CAST(SUBSTRING(MonthYear, 5, 2) AS INT) Desc")
 
             loadGrid("Select * From vGastosAll Where añomes='" + cbMes.Text + "'")
             cbMes.Text = ""
@@ -155,8 +160,9 @@ Public Class frmRegistrarGastos
             Loaded = True
 
         Catch ex As Exception
-            ' Any failure while loading ends here without a message. Loaded then stays False, so
+            ' Any failure while loading ends here with its message. Loaded then stays False, so
             ' picking a month never reloads the grid.
+            MsgBox(ex.ToString())
             Return
         End Try
 
@@ -164,9 +170,10 @@ Public Class frmRegistrarGastos
 
     Private Sub picRegistro_Click(sender As Object, e As EventArgs) Handles picRegistro.Click
         Dim SqlStrCmd As String
+        Dim conn As New SqlConnection()
         Try
-            ' Empty or non-numeric text makes CDec throw before the other checks run. The Catch
-            ' below then shows the same message.
+            ' Empty or non-numeric text makes CDec throw an InvalidCastException before the other
+            ' checks run. The Catch below then shows the same message.
             If (CDec(txtCantidad.Text) <= 0 Or txtCantidad.Text = "" Or Not IsNumeric(txtCantidad.Text)) Then
                 MsgBox("La cantidad debe ser un numero mayor a $0", vbCritical, "Error: Cantidad Invalilda")
                 Return
@@ -175,7 +182,6 @@ Public Class frmRegistrarGastos
             ' Apostrophes are removed from the shown text as well as from the saved description.
             txtDescripcion.Text = Replace(txtDescripcion.Text, "'", "")
 
-            Dim conn As New SqlConnection()
             conn.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             conn.Open()
 
@@ -189,8 +195,7 @@ Public Class frmRegistrarGastos
             Dim OleDB2 As New SqlDataAdapter(sqlCmd)
             Dim Dt2 As New DataTable
             OleDB2.Fill(Dt2)
-            ' If no subcategory matches, this throws and the Catch below reports it as an invalid
-            ' amount.
+            ' If no subcategory matches, this throws and the Catch below shows the error.
             Dim Row As DataRow = Dt2.Rows(0)
 
             Dim SCID As String
@@ -198,11 +203,13 @@ Public Class frmRegistrarGastos
 
             'insert new gastos:
             SqlStrCmd = "Insert Into Gastos Values ('" & Year(Today) & Month(Today) & "'," & (cbCategoria.SelectedIndex + 1).ToString &
-                "," & SCID & ",'" & dtFecha.Value & "',@Descripcion,@Cantidad)"
+                "," & SCID & ",@Fecha,@Descripcion,@Cantidad)"
             ' The month key comes from today's date, not from dtFecha, so an expense is always
             ' booked under the current month. The unnamed VALUES list must match the Gastos column
-            ' order: month key, category, subcategory, date, description, amount.
+            ' order: month key, category, subcategory, date, description, amount. The date goes as
+            ' a date, so the server reads it the same in every culture.
             sqlCmd = New SqlCommand(SqlStrCmd, conn)
+            sqlCmd.Parameters.AddWithValue("@Fecha", dtFecha.Value)
             sqlCmd.Parameters.AddWithValue("@Descripcion", txtDescripcion.Text)
             sqlCmd.Parameters.AddWithValue("@Cantidad", CDec(txtCantidad.Text))
             sqlCmd.ExecuteNonQuery()
@@ -230,7 +237,9 @@ Public Class frmRegistrarGastos
             DataGridView1.DataSource = Dt
 
             ' Moving back to the first category re-runs cbCategoria_SelectedIndexChanged, which
-            ' reloads the subcategories and the budget boxes.
+            ' reloads the subcategories and the budget boxes. When the first category is already
+            ' selected the index does not change, so the handler is called directly.
+            If cbCategoria.SelectedIndex = 0 Then cbCategoria_SelectedIndexChanged(sender, e)
             cbCategoria.SelectedIndex = 0
             txtCantidad.Text = FormatCurrency(0)
 
@@ -239,8 +248,12 @@ Public Class frmRegistrarGastos
             conn.Close()
             txtCantidad.Text = ""
 
-        Catch ex As Exception
+        Catch ex As InvalidCastException
             MsgBox("La cantidad debe ser un numero mayor a $0", vbCritical, "Error: Cantidad Invalilda")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error: Hubo un problema")
+        Finally
+            conn.Close()
         End Try
 
     End Sub
@@ -344,8 +357,8 @@ Public Class frmRegistrarGastos
             Dt = New DataTable
 
             OleDB.Fill(Dt)
-            ' If there is no budget row for this month and category, this throws. The handler then
-            ' returns silently, leaving the previous budget figures shown.
+            ' A category with no budget row for this month shows a budget and remainder of zero.
+            If Dt.Rows.Count = 0 Then Dt.Rows.Add(0, 0)
             Dim Row As DataRow = Dt.Rows(0)
 
             txtPresupuestado.Text = FormatCurrency(Row.Item(0).ToString)
@@ -418,10 +431,11 @@ Public Class frmRegistrarGastos
 
 
         With frmGastosEdit
-            ' The column positions follow vGastosAll: 0 PID, 3 category, 4 subcategory, 5 amount,
-            ' 6 description.
+            ' The column positions follow vGastosAll: 0 PID, 2 date, 3 category, 4 subcategory,
+            ' 5 amount, 6 description.
             Dim CurrRow = DataGridView1.CurrentRow.Index
             .PID = DataGridView1.Item(0, CurrRow).Value.ToString
+            .Fecha = DataGridView1.Item(2, CurrRow).Value.ToString
             .txtCategoria = DataGridView1.Item(3, CurrRow).Value.ToString
             .txtSubCategoria = DataGridView1.Item(4, CurrRow).Value.ToString
             .txtDescripcion.Text = DataGridView1.Item(6, CurrRow).Value.ToString
