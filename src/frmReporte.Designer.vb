@@ -259,7 +259,7 @@ Partial Class frmReporte
         Series1.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Pie
         Series1.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Series1.IsValueShownAsLabel = True
-        Series1.LabelFormat = "#%"
+        Series1.Label = "#PERCENT{P0}"
         Series1.LabelToolTip = "#VALX"
         Series1.Legend = "Legend1"
         Series1.Name = "Gastos"

@@ -20,7 +20,8 @@ Public Class frmReporte
         Dim dr As DataRow
 
 
-        ' Requires a row for the month. With none, this throws to the caller's handler.
+        ' A month with no income or budget row shows zeros.
+        If dt.Rows.Count = 0 Then dt.Rows.Add(monthYear, 0, 0, 0)
         dr = dt.Rows(0)
 
         Dim Ingreso, Presupuesto, Gasto As String
@@ -33,13 +34,21 @@ Public Class frmReporte
         lblPresupuesto.Text = "Presupuesto: " & Presupuesto
         lblGasto.Text = "Gasto: " & Gasto
 
-        progBar_Ingreso.Value = 100 * (CDec(Ingreso) / CDec(Ingreso))
-        ' Income 2000 and budget 1500 give 75. Value accepts only 0 to 100, so budget must not
-        ' exceed income, and income must not be zero.
-        progBar_Presupuesto.Value = 100 * (CDec(Presupuesto) / CDec(Ingreso))
-        ' Spending over budget pins the bar full rather than exceeding 100.
+        ' Income 2000 and budget 1500 give 75. Value accepts only 0 to 100, so a budget over the
+        ' income pins the bar full; a zero income leaves its own bar empty.
+        If CDec(Ingreso) = 0 Then
+            progBar_Ingreso.Value = 0
+            progBar_Presupuesto.Value = If(CDec(Presupuesto) > 0, 100, 0)
+        Else
+            progBar_Ingreso.Value = 100 * (CDec(Ingreso) / CDec(Ingreso))
+            progBar_Presupuesto.Value = Math.Min(100, 100 * (CDec(Presupuesto) / CDec(Ingreso)))
+        End If
+        ' Spending over budget pins the bar full rather than exceeding 100; a zero budget with no
+        ' spending leaves it empty.
         If CDec(Gasto) > CDec(Presupuesto) Then
             progBar_Gasto.Value = 100
+        ElseIf CDec(Presupuesto) = 0 Then
+            progBar_Gasto.Value = 0
         Else
             progBar_Gasto.Value = 100 * (CDec(Gasto) / CDec(Presupuesto))
         End If
@@ -53,7 +62,10 @@ Public Class frmReporte
             FillMetrics("SELECT * From vIngresoPresupGasto Where MonthYear = @MonthYear", Year(Today) & Month(Today))
             ' The union lists the current month even before it has any spending. UNION drops the
             ' duplicate once it does.
-            loadmonths("Select @MonthYear as MonthYear union Select Distinct MonthYear From Gastos Order by 1 Desc", Year(Today) & Month(Today))
+            ' The keys are not zero padded (20263, 202612), so they are sorted by the year, then
+            ' by the month as a number, newest first.
+            loadmonths("Select MonthYear From (Select @MonthYear as MonthYear union Select Distinct MonthYear From Gastos) as Months " &
+                       "Order by SUBSTRING(MonthYear, 1, 4) Desc, CAST(SUBSTRING(MonthYear, 5, 2) AS INT) Desc", Year(Today) & Month(Today))
             ' loaded is set only after loadmonths, because binding cbMes fires
             ' SelectedIndexChanged before the list is ready. The explicit call below then draws
             ' the first listed month.
@@ -76,6 +88,7 @@ Public Class frmReporte
             Dim cmdb As New SqlCommandBuilder(da)
             Dim dt As New DataTable()
             da.Fill(dt)
+            cn.Close()
 
             bindingSourceCB.DataSource = dt
             cbMes.DataSource = dt

@@ -85,7 +85,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property BorderDashStyle As ChartDashStyle
         Public Property BorderWidth As Integer
         Public Property IsValueShownAsLabel As Boolean
-        Public Property LabelFormat As String
+        Public Property Label As String
         Public Property LabelToolTip As String
         Public Property ShadowColor As Color
         Public Property SmartLabelStyle As New SmartLabelStyle
