@@ -20,12 +20,18 @@ Public Class frmGoogleDrive
         If service.ApplicationName <> "Google Drive API Presupuesto" Then createservice()
 
 
-        Dim MyFile As New Google.Apis.Drive.v2.Data.File()
+        ' The file keeps its name in Drive.
+        Dim MyFile As New Google.Apis.Drive.v2.Data.File() With {.Title = Path.GetFileName(vfilepath)}
         ' The whole file is read into memory before the upload starts.
         Dim byteArray As Byte() = System.IO.File.ReadAllBytes(vfilepath)
         Dim stream As New System.IO.MemoryStream(byteArray)
         Dim request As FilesResource.InsertMediaUpload = service.Files.Insert(MyFile, stream, MyFile.MimeType)
-        request.Upload()
+        ' Upload does not throw: a failure comes back in its progress.
+        Dim progress As IUploadProgress = request.Upload()
+        If progress.Status <> UploadStatus.Completed Then
+            MsgBox("Upload of file (" + vfilepath + ") Failed: " + progress.Exception.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
 
         Dim file = request.ResponseBody
         MsgBox("Upload of file (" + vfilepath + ") Finished!!!")
@@ -41,7 +47,12 @@ Public Class frmGoogleDrive
     End Sub
 
     Private Sub btnGoogle_Click(sender As Object, e As EventArgs) Handles btnGoogle.Click
-        uploadFile(filePath.Text)
+        ' Before a file is chosen, filePath holds its placeholder text, which names no file.
+        Try
+            uploadFile(filePath.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
     Private Sub frmGoogleDrive_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -68,12 +79,14 @@ Public Class frmGoogleDrive
                     Continue For
                 End If
                 ' FileMode.Create overwrites an existing file with the same name.
-                Dim fs = New FileStream(targetPath, FileMode.Create, FileAccess.ReadWrite)
-                service.Files.Get(filename).Download(fs)
-                fs.Close()
+                Using fs = New FileStream(targetPath, FileMode.Create, FileAccess.ReadWrite)
+                    service.Files.Get(filename).Download(fs)
+                    fs.Close()
+                End Using
             Next
         Catch ex As Exception
-
+            ' Nothing or only part was downloaded.
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 End Class

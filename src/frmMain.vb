@@ -49,8 +49,11 @@ Public Class frmMain
 
             Try
                 ' Any failure loading or naming the image is swallowed, so the tick still advances
-                ' i.
+                ' i. The image shown before is disposed once the next one is in place, which
+                ' releases its file.
+                Dim previousImage As Image = PictureBox1.BackgroundImage
                 PictureBox1.BackgroundImage = System.Drawing.Image.FromFile(ListBox1.Items(i).ToString())
+                If previousImage IsNot Nothing Then previousImage.Dispose()
 
                 TextBox1.Text = Replace(ListBox1.Items(i).ToString(), IO.Path.Combine(Application.StartupPath, "images") & IO.Path.DirectorySeparatorChar, "")
 
@@ -128,6 +131,7 @@ Public Class frmMain
             Else
                 MsgBox("Primero debe crear el presupuesto del mes", MsgBoxStyle.Exclamation, "No existe Presupuesto")
             End If
+            dbconex.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -153,6 +157,7 @@ Public Class frmMain
             Else
                 MsgBox("Primero debe crear el presupuesto del mes", MsgBoxStyle.Exclamation, "No existe Presupuesto")
             End If
+            dbconex.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -178,7 +183,8 @@ Public Class frmMain
 
     Private Sub OpenWebPage()
         Try
-            Dim target As String = TextBox1.Text.Trim()
+            ' This runs on its own thread, so the address is read on the window's thread.
+            Dim target As String = CStr(TextBox1.Invoke(Function() TextBox1.Text)).Trim()
             Dim webUri As Uri = Nothing
             If Not (Uri.TryCreate(target, UriKind.Absolute, webUri) AndAlso IsWebUri(webUri)) Then
                 If Not (Uri.TryCreate("http://" & target, UriKind.Absolute, webUri) AndAlso IsWebUri(webUri)) Then

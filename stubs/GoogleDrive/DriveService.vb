@@ -8,6 +8,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports System.Threading.Tasks
 Imports Google.Apis.Services
+Imports Google.Apis.Upload
 
 Namespace Global.Google.Apis.Drive.v2
 
@@ -66,16 +67,28 @@ Namespace Global.Google.Apis.Drive.v2
             Friend Content As Stream
             Public Property ResponseBody As Data.File
 
-            ' A file with no parents goes to Drive's "root" folder, under a new id.
-            Public Sub Upload()
-                Dim id = Guid.NewGuid().ToString("N")
-                Dim name = If(String.IsNullOrEmpty(Body.OriginalFilename), id, Body.OriginalFilename)
-                Directory.CreateDirectory(Path.Combine(Root, "root"))
-                Using target = File.Create(Path.Combine(Root, "root", name))
-                    Content.CopyTo(target)
-                End Using
-                ResponseBody = New Data.File With {.Id = "root/" & name, .OriginalFilename = name, .MimeType = Body.MimeType}
-            End Sub
+            ' A file with no parents goes to Drive's "root" folder, named by its title (else a new
+            ' id). As the real client's, a failure is not thrown but returned in the progress.
+            Public Function Upload() As IUploadProgress
+                Try
+                    Dim name = If(String.IsNullOrEmpty(Body.Title), Guid.NewGuid().ToString("N"), Body.Title)
+                    Directory.CreateDirectory(Path.Combine(Root, "root"))
+                    Using target = File.Create(Path.Combine(Root, "root", name))
+                        Content.CopyTo(target)
+                    End Using
+                    ResponseBody = New Data.File With {.Id = "root/" & name, .Title = name, .OriginalFilename = name, .MimeType = Body.MimeType}
+                    Return New Progress With {.Status = UploadStatus.Completed, .BytesSent = Content.Length}
+                Catch ex As Exception
+                    Return New Progress With {.Status = UploadStatus.Failed, .Exception = ex}
+                End Try
+            End Function
+
+            Private Class Progress
+                Implements IUploadProgress
+                Public Property Status As UploadStatus Implements IUploadProgress.Status
+                Public Property BytesSent As Long Implements IUploadProgress.BytesSent
+                Public Property Exception As Exception Implements IUploadProgress.Exception
+            End Class
         End Class
 
         Public Class GetRequest
@@ -95,6 +108,7 @@ Namespace Global.Google.Apis.Drive.v2.Data
 
     Public Class File
         Public Property Id As String
+        Public Property Title As String
         Public Property OriginalFilename As String
         Public Property MimeType As String
     End Class
