@@ -29,7 +29,7 @@ Public Class frmGoogleDrive
         ' Upload does not throw: a failure comes back in its progress.
         Dim progress As IUploadProgress = request.Upload()
         If progress.Status <> UploadStatus.Completed Then
-            MsgBox("Upload of file (" + vfilepath + ") Failed: " + progress.Exception.Message, MsgBoxStyle.Critical)
+            MsgBox("Upload of file (" + vfilepath + ") Failed: " + progress.Exception.Message, MsgBoxStyle.Critical, "Error: Hubo un problema")
             Exit Sub
         End If
 
@@ -51,7 +51,7 @@ Public Class frmGoogleDrive
         Try
             uploadFile(filePath.Text)
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error: Hubo un problema")
         End Try
     End Sub
 
@@ -86,7 +86,7 @@ Public Class frmGoogleDrive
             Next
         Catch ex As Exception
             ' Nothing or only part was downloaded.
-            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error: Hubo un problema")
         End Try
     End Sub
 End Class
