@@ -75,6 +75,59 @@ Public Class BudgetTests
     End Sub
 
     <Fact>
+    Public Sub Sums_ResetTheBoxThatCannotBeRead_AndKeepTheBoxJustEdited()
+        Dim seen As New List(Of String)
+        Using screen As New frmPresupuesto
+            Run(Sub() screen.ShowDialog(),
+                Sub(w)
+                    screen.txtIngreso.Text = "1000"
+                    screen.btnActualizar.PerformClick()
+                    ' One group from each of the three files that hold the sums.
+                    For Each boxes In {(screen.txtCaridadCaridad, screen.txtCaridadDiesmo, screen.txtCaridadTotal),
+                                       (screen.txtUtilidadGas, screen.txtUtilidadElectricidad, screen.txtUtilidadTotal),
+                                       (screen.txtPersonalRegalo, screen.txtPersonalPension, screen.txtPersonalTotal)}
+                        boxes.Item1.Text = ""
+                        Enter(boxes.Item2, "10")
+                        seen.AddRange({boxes.Item1.Text, boxes.Item2.Text, boxes.Item3.Text})
+                    Next
+                    screen.Close()
+                End Sub)
+        End Using
+        Assert.Equal({"$0.00", "$10.00", "$10.00", "$0.00", "$10.00", "10", "$0.00", "$10.00", "10"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub Save_WithABoxLeftEmpty_StoresNothing_AndTheNextSaveCreatesTheWholeBudget()
+        Dim afterFailure As Long
+        Using main As New frmMain
+            Dim titles = Run(Sub() Click(main.picPresupuesto),
+                             Sub(w)
+                                 Dim screen = CType(w, frmPresupuesto)
+                                 screen.txtIngreso.Text = "1000"
+                                 screen.btnActualizar.PerformClick()
+                                 Enter(screen.txtCaridadDiesmo, "100")
+                                 ' Emptied and saved with the mouse, so the box is never left.
+                                 screen.txtCasaAlquiler.Text = ""
+                                 Click(screen.picSave)
+                                 afterFailure = CLng(Scalar("SELECT (SELECT COUNT(*) FROM PresupuestoSummary) + (SELECT COUNT(*) FROM PresupuestoDetail)"))
+                                 screen.txtCasaAlquiler.Text = "50"
+                                 Click(screen.picSave)
+                                 screen.Close()
+                             End Sub,
+                             Sub(w) Answer(w, "Yes"),
+                             Sub(w) w.Close(),
+                             Sub(w) w.Close(),
+                             Sub(w) Answer(w, "Yes"),
+                             Sub(w) w.Close())
+
+            Assert.Equal({"Crear Presupuesto", "Confirmar: Desea Continuar?", "Wellaro", "Error: Hubo un problema", "Confirmar: Desea Continuar?", "Exito: Presupuesto Creado"}, titles)
+        End Using
+        Assert.Equal(0L, afterFailure)
+        Assert.Equal(68L, Scalar("SELECT COUNT(*) FROM PresupuestoDetail"))
+        Assert.Equal({100D, 50D}, Query("SELECT Presupuestado FROM PresupuestoDetail WHERE SubCategoriaID IN (2, 11) ORDER BY 1 DESC").Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(0))))
+    End Sub
+
+    <Fact>
     Public Sub EnterAndArrows_MoveThroughTheFieldsInOrder_AndWrapThroughTheIncome()
         Dim path As New List(Of String)
         Using screen As New frmPresupuesto
@@ -105,7 +158,7 @@ Public Class BudgetTests
     End Sub
 
     <Fact>
-    Public Sub Reopen_LoadsTheSavedMonth_AndSaveUpdatesItWithRemaindersFromTheExpenses()
+    Public Sub Reopen_LoadsTheSavedMonth_AFailedSaveChangesNothing_AndSaveUpdatesItWithRemaindersFromTheExpenses()
         SaveBudget(ThisMonth, 2000, (2, 100), (11, 500))
         Exec("INSERT INTO Gastos (MonthYear, CategoryID, SubCategoryID, Fecha, Descripcion, Gasto) VALUES (@p0, 3, 11, '12/1/2026', 'Alquiler', 120)", ThisMonth)
         Dim loaded As New List(Of String)
@@ -115,15 +168,22 @@ Public Class BudgetTests
                                  Dim screen = CType(w, frmPresupuesto)
                                  loaded.AddRange({screen.pnlPresup.Visible.ToString(), screen.txtIngreso.Text, screen.txtCaridadDiesmo.Text, screen.txtCasaAlquiler.Text, screen.txtCasaTotal.Text, screen.txtRemanente.Text})
                                  Enter(screen.txtCasaAlquiler, "600")
+                                 screen.txtCaridadDiesmo.Text = "cien"
+                                 Click(screen.picSave)
+                                 loaded.Add(CStr(CDec(Scalar("SELECT PresupuestoTotal FROM PresupuestoSummary"))))
+                                 screen.txtCaridadDiesmo.Text = "100"
                                  Click(screen.picSave)
                                  screen.Close()
                              End Sub,
                              Sub(w) Answer(w, "Yes"),
+                             Sub(w) w.Close(),
+                             Sub(w) w.Close(),
+                             Sub(w) Answer(w, "Yes"),
                              Sub(w) w.Close())
 
-            Assert.Equal({"Crear Presupuesto", "Confirmar: Desea Continuar?", "Informacion: Exito Presupuesto Creado"}, titles)
+            Assert.Equal({"Crear Presupuesto", "Confirmar: Desea Continuar?", "Wellaro", "Error: Hubo un problema", "Confirmar: Desea Continuar?", "Informacion: Exito Presupuesto Creado"}, titles)
         End Using
-        Assert.Equal({"True", "$2,000.00", "100", "500", "500", "$1,400.00"}, loaded)
+        Assert.Equal({"True", "$2,000.00", "100", "500", "500", "$1,400.00", "600"}, loaded)
         Assert.Equal(600D, CDec(Scalar("SELECT Presupuestado FROM PresupuestoDetail WHERE SubCategoriaID = 11")))
         Assert.Equal({700D, 1300D}, Query("SELECT PresupuestoTotal, IngresoRemanente FROM PresupuestoSummary").Rows(0).ItemArray.Select(Function(v) CDec(v)))
         Assert.Equal({"1:100:100", "3:600:480"}, Query("SELECT CategoryID, Presupuesto, Remanente FROM PresupuestoSummaryCategory WHERE Presupuesto > 0 ORDER BY 1").Rows.Cast(Of DataRow)().Select(Function(r) String.Join(":", r.ItemArray)))

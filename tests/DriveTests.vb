@@ -9,7 +9,7 @@ Public Class DriveTests
     End Sub
 
     <Fact>
-    Public Sub Upload_PutsTheFileChosenWithBuscarArchivoIntoDrive()
+    Public Sub Upload_PutsTheFileChosenWithBuscarArchivoIntoDriveUnderItsName()
         Dim drive = CleanFolder("GoogleDrive", "root")
         Dim chosen = Path.Combine(CleanFolder("subir"), "anuncio.png")
         File.WriteAllBytes(chosen, {1, 2, 3, 4})
@@ -24,18 +24,47 @@ Public Class DriveTests
 
             Assert.Equal(chosen, screen.filePath.Text)
             Assert.Single(titles)
-            Assert.Equal({1, 2, 3, 4}, File.ReadAllBytes(Directory.GetFiles(drive).Single()))
+            Assert.Equal({1, 2, 3, 4}, File.ReadAllBytes(Path.Combine(drive, "anuncio.png")))
         End Using
     End Sub
 
     <Fact>
-    Public Sub Download_FetchesEveryFileOfTheDriveFolderIntoImages()
+    Public Sub Upload_BeforeAFileIsChosen_OrWhenDriveRefusesIt_ReportsAnError()
+        Dim chosen = Path.Combine(CleanFolder("subir"), "anuncio.png")
+        File.WriteAllBytes(chosen, {1, 2, 3, 4})
+        ' A folder of the same name in Drive's root makes the upload fail.
+        Directory.CreateDirectory(Path.Combine(CleanFolder("GoogleDrive", "root"), "anuncio.png"))
+        Using screen As New frmGoogleDrive
+            screen.Show()
+            Dim titles = Run(Sub() screen.btnGoogle.PerformClick())
+            screen.filePath.Text = chosen
+            titles.AddRange(Run(Sub() screen.btnGoogle.PerformClick()))
+
+            Assert.Equal({"Error: Hubo un problema", "Error: Hubo un problema"}, titles)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Download_FetchesEveryFileOfTheDriveFolderIntoImages_AndReportsAFailure()
         Dim drive = CleanFolder("GoogleDrive", "YOUR_FOLDER_ID")
         Dim images = CleanFolder("images")
         File.WriteAllText(Path.Combine(drive, "A_uno.png"), "uno")
         File.WriteAllText(Path.Combine(drive, "dos.jpg"), "dos")
         Using screen As New frmGoogleDrive
             screen.Show()
+            Directory.Delete(images)
+            Dim failed = False
+            Dim titles = Run(Sub()
+                                 screen.btndownload.PerformClick()
+                                 WaitFor(Function() failed)
+                             End Sub,
+                             Sub(w)
+                                 failed = True
+                                 w.Close()
+                             End Sub)
+            Assert.Equal({"Error: Hubo un problema"}, titles)
+
+            CleanFolder("images")
             screen.btndownload.PerformClick()
 
             Assert.True(WaitFor(Function() Directory.GetFiles(images).Length = 2))

@@ -11,6 +11,14 @@ Public Class ExpenseTests
         DisposeWindows()
     End Sub
 
+    ''' <summary>September and October of last year: keys that sort wrongly as text (20259, 202510).</summary>
+    Private Shared ReadOnly LastSeptember As String = CStr(Year(Today) - 1) & "9"
+    Private Shared ReadOnly LastOctober As String = CStr(Year(Today) - 1) & "10"
+
+    Private Shared Function Months(list As ComboBox) As String()
+        Return list.Items.Cast(Of DataRowView)().Select(Function(m) m("MonthYear").ToString()).ToArray()
+    End Function
+
     Private Shared Sub AddExpense(month As String, category As Integer, subCategory As Integer, description As String, amount As Decimal)
         Exec("INSERT INTO Gastos (MonthYear, CategoryID, SubCategoryID, Fecha, Descripcion, Gasto) VALUES (@p0, @p1, @p2, '1/1/2026', @p3, @p4)", month, category, subCategory, description, amount)
     End Sub
@@ -50,7 +58,7 @@ Public Class ExpenseTests
     End Sub
 
     <Fact>
-    Public Sub Register_WithEnterOrThePencil_SavesTheExpense_LowersTheRemainder_AndListsIt()
+    Public Sub Register_WithEnterOrThePencil_SavesTheExpenseAndItsDate_LowersTheRemainder_AndListsIt()
         SaveBudget(ThisMonth, 1000, (4, 300), (2, 100))
         Dim seen As New List(Of String)
         Dim titles = OnExpenses(Sub(screen)
@@ -64,12 +72,14 @@ Public Class ExpenseTests
                                     screen.txtDescripcion.Text = "Iglesia"
                                     screen.txtCantidad.Text = "40.50"
                                     Click(screen.picRegistro)
+                                    seen.Add(screen.txtRemanente.Text)
                                     seen.AddRange(Grid(screen))
                                 End Sub)
 
         Assert.Equal({"Registrar Gastos"}, titles)
-        Assert.Equal({"Fondo de Emergencia", "$300.00", "$300.00", "Emergencia:75", "Iglesia:40.5"}, seen)
-        Assert.Equal({ThisMonth & ":2:4:Emergencia:75", ThisMonth & ":1:2:Iglesia:40.5"}, Rows("SELECT MonthYear, CategoryID, SubCategoryID, Descripcion, Gasto FROM Gastos ORDER BY PID"))
+        Assert.Equal({"Fondo de Emergencia", "$300.00", "$300.00", "$59.50", "Emergencia:75", "Iglesia:40.5"}, seen)
+        Dim stored = ":" & Today.ToString("yyyy-MM-dd")
+        Assert.Equal({ThisMonth & ":2:4:Emergencia:75" & stored, ThisMonth & ":1:2:Iglesia:40.5" & stored}, Rows("SELECT MonthYear, CategoryID, SubCategoryID, Descripcion, Gasto, date(Fecha) FROM Gastos ORDER BY PID"))
         Assert.Equal({"1:59.5", "2:225"}, Rows("SELECT CategoryID, Remanente FROM PresupuestoSummaryCategory WHERE CategoryID < 3 ORDER BY 1"))
     End Sub
 
@@ -88,19 +98,22 @@ Public Class ExpenseTests
     End Sub
 
     <Fact>
-    Public Sub AnotherMonth_FromTheList_ReloadsTheGridAndTheLabel()
+    Public Sub AnotherMonth_FromTheNewestFirstList_ReloadsTheGridAndTheLabel()
         SaveBudget(ThisMonth, 1000, (4, 300))
         AddExpense(ThisMonth, 2, 4, "Este mes", 10)
         AddExpense("20243", 4, 15, "Marzo", 20)
+        AddExpense(LastSeptember, 4, 15, "Septiembre", 5)
+        AddExpense(LastOctober, 4, 15, "Octubre", 5)
         Dim seen As New List(Of String)
         OnExpenses(Sub(screen)
+                       seen.AddRange(Months(screen.cbMes))
                        seen.AddRange(Grid(screen))
                        PickMonth(screen.cbMes, "20243")
                        seen.Add(screen.lblGastosDe.Text)
                        seen.AddRange(Grid(screen))
                    End Sub)
 
-        Assert.Equal({"Este mes:10", "Gastos de Marzo", "Marzo:20"}, seen)
+        Assert.Equal({ThisMonth, LastOctober, LastSeptember, "20243", "Este mes:10", "Gastos de Marzo", "Marzo:20"}, seen)
     End Sub
 
     <Fact>
@@ -123,14 +136,18 @@ Public Class ExpenseTests
     End Sub
 
     <Fact>
-    Public Sub Edit_ByDoubleClick_ChangesTheExpense_RecomputesTheRemainders_AndReloadsTheList()
+    Public Sub Edit_ByDoubleClick_ChangesTheExpense_KeepsItsMonthAndDate_RecomputesTheRemainders_AndReloadsTheList()
         SaveBudget(ThisMonth, 1000, (4, 300), (9, 800))
+        SaveBudget("20243", 1000, (4, 100))
         AddExpense(ThisMonth, 2, 4, "Compra", 50)
+        AddExpense("20243", 2, 4, "Marzo", 30)
         Dim shown As New List(Of String)
         Dim listed As String() = Nothing
         Dim titles = OnExpenses(Sub(screen)
                                     Raise(screen.DataGridView1, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
                                     listed = Grid(screen)
+                                    PickMonth(screen.cbMes, "20243")
+                                    Raise(screen.DataGridView1, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
                                 End Sub,
                                 Sub(w)
                                     Dim edit = CType(w, frmGastosEdit)
@@ -139,22 +156,30 @@ Public Class ExpenseTests
                                     edit.txtDescripcion.Text = "Hipoteca"
                                     edit.txtCantidad.Text = "80"
                                     Click(edit.picRegistro)
+                                End Sub,
+                                Sub(w)
+                                    Dim edit = CType(w, frmGastosEdit)
+                                    shown.Add(edit.dtFecha.Value.ToString("yyyy-MM-dd"))
+                                    edit.txtCantidad.Text = "40"
+                                    Click(edit.picRegistro)
                                 End Sub)
 
-        Assert.Equal({"Registrar Gastos", "Editar Gastos"}, titles)
-        Assert.Equal({"Ahorro", "Fondo de Emergencia", "Compra", "50"}, shown)
+        Assert.Equal({"Registrar Gastos", "Editar Gastos", "Editar Gastos"}, titles)
+        Assert.Equal({"Ahorro", "Fondo de Emergencia", "Compra", "50", "2026-01-01"}, shown)
         Assert.Equal({"Hipoteca:80"}, listed)
-        Assert.Equal({ThisMonth & ":3:9:Hipoteca:80"}, Rows("SELECT MonthYear, CategoryID, SubCategoryID, Descripcion, Gasto FROM Gastos"))
-        Assert.Equal({"2:300", "3:720"}, Rows("SELECT CategoryID, Remanente FROM PresupuestoSummaryCategory WHERE CategoryID IN (2, 3) ORDER BY 1"))
+        Assert.Equal({ThisMonth & ":3:9:Hipoteca:80:2026-01-01", "20243:2:4:Marzo:40:2026-01-01"}, Rows("SELECT MonthYear, CategoryID, SubCategoryID, Descripcion, Gasto, date(Fecha) FROM Gastos ORDER BY PID"))
+        Assert.Equal({ThisMonth & ":2:300", ThisMonth & ":3:720", "20243:2:60"}, Rows("SELECT MonthYear, CategoryID, Remanente FROM PresupuestoSummaryCategory WHERE CategoryID IN (2, 3) AND Presupuesto > 0 ORDER BY 1 DESC, 2"))
     End Sub
 
     <Fact>
-    Public Sub Reports_ShowTheMonthsSpendingByCategory_WithIncomeBudgetAndSpending_AndAnotherMonth()
-        SaveBudget(ThisMonth, 2000, (4, 300), (15, 500))
-        SaveBudget("20243", 1000, (21, 100))
+    Public Sub Reports_ShowTheMonthsSpendingByCategory_WithIncomeBudgetAndSpending_AndAnotherMonthFromTheNewestFirstList()
+        SaveBudget(ThisMonth, 500, (4, 300), (15, 500))
+        SaveBudget(LastSeptember, 1000, (21, 100))
+        SaveBudget(LastOctober, 0, (21, 100))
         AddExpense(ThisMonth, 2, 4, "Ahorro", 100)
         AddExpense(ThisMonth, 4, 15, "Mercado", 150)
-        AddExpense("20243", 5, 21, "Luz", 40)
+        AddExpense(LastSeptember, 5, 21, "Luz", 40)
+        AddExpense(LastOctober, 5, 21, "Gas", 30)
         Dim seen As New List(Of String)
         Using main As New frmMain
             Dim titles = Run(Sub() Click(main.picReportes),
@@ -164,7 +189,10 @@ Public Class ExpenseTests
                                      {report.lblGastosDe.Text, report.lblIngreso.Text, report.lblPresupuesto.Text, report.lblGasto.Text,
                                       report.progBar_Ingreso.Value & "/" & report.progBar_Presupuesto.Value & "/" & report.progBar_Gasto.Value}))
                                  read()
-                                 PickMonth(report.cbMes, "20243")
+                                 seen.AddRange(Months(report.cbMes))
+                                 PickMonth(report.cbMes, LastSeptember)
+                                 read()
+                                 PickMonth(report.cbMes, LastOctober)
                                  read()
                                  report.Close()
                              End Sub)
@@ -172,8 +200,11 @@ Public Class ExpenseTests
             Assert.Single(titles)
         End Using
         Assert.StartsWith("Gastos de ", seen(2))
-        Assert.Equal({"Ahorro=100", "Comida=150", seen(2), "Ingreso: $2,000.00", "Presupuesto: $800.00", "Gasto: $250.00", "100/40/31",
-                      "Utilidades=40", "Gastos de Marzo", "Ingreso: $1,000.00", "Presupuesto: $100.00", "Gasto: $40.00", "100/10/40"}, seen)
+        ' This month's budget is over its income; last October has no income.
+        Assert.Equal({"Ahorro=100", "Comida=150", seen(2), "Ingreso: $500.00", "Presupuesto: $800.00", "Gasto: $250.00", "100/100/31",
+                      ThisMonth, LastOctober, LastSeptember,
+                      "Utilidades=40", "Gastos de Septiembre", "Ingreso: $1,000.00", "Presupuesto: $100.00", "Gasto: $40.00", "100/10/40",
+                      "Utilidades=30", "Gastos de Octubre", "Ingreso: $0.00", "Presupuesto: $100.00", "Gasto: $30.00", "0/100/30"}, seen)
     End Sub
 
 End Class

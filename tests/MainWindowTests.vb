@@ -48,7 +48,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Sponsors_AreFetchedFromDriveAtStart_AndShownInTurnWithTheirAddress()
+    Public Sub Sponsors_AreFetchedFromDriveAtStart_AndShownInTurnWithTheirAddress_EachReleasedWhenReplaced()
         Dim drive = CleanFolder("GoogleDrive", "YOUR_FOLDER_ID")
         Dim images = CleanFolder("images")
         File.WriteAllText(Path.Combine(images, "A_viejo.png"), "left from an earlier run")
@@ -62,8 +62,10 @@ Public Class MainWindowTests
             main.timeImages.Interval = 200
             main.timeGoogle.Interval = 400
             main.Show()
+            Ui.WaitFor(Function() main.PictureBox1.BackgroundImage IsNot Nothing)
+            Dim first = main.PictureBox1.BackgroundImage
             Dim titles As New HashSet(Of String)
-            Ui.WaitFor(Function() titles.Add(main.Text) AndAlso titles.Count = 4)
+            Ui.WaitFor(Function() titles.Add(main.Text) AndAlso titles.Count = 3)
 
             Assert.False(File.Exists(Path.Combine(images, "A_viejo.png")))
             Assert.Equal({"A_name.png", "A_tienda^ofertas.png", "logo.png"}, Directory.GetFiles(images).Select(AddressOf Path.GetFileName).OrderBy(Function(n) n))
@@ -71,6 +73,8 @@ Public Class MainWindowTests
             Assert.Contains("wellaro (Presupuesto) - Auspiciado por (tienda/ofertas)", titles)
             Assert.Contains("wellaro (Presupuesto) - visitanos www.wellaro.example", titles)
             Assert.NotNull(main.PictureBox1.BackgroundImage)
+            ' The image shown before is disposed, which releases its file.
+            Assert.Throws(Of ArgumentException)(Function() first.Width)
         End Using
     End Sub
 
