@@ -184,7 +184,7 @@ Public Class frmMain
     Private Sub OpenWebPage()
         Try
             ' This runs on its own thread, so the address is read on the window's thread.
-            Dim target As String = CStr(TextBox1.Invoke(Function() TextBox1.Text)).Trim()
+            Dim target As String = CStr(Me.Invoke(Function() TextBox1.Text)).Trim()
             Dim webUri As Uri = Nothing
             If Not (Uri.TryCreate(target, UriKind.Absolute, webUri) AndAlso IsWebUri(webUri)) Then
                 If Not (Uri.TryCreate("http://" & target, UriKind.Absolute, webUri) AndAlso IsWebUri(webUri)) Then
