@@ -117,8 +117,7 @@ Public Class BudgetTests
                              Sub(w) Answer(w, "Yes"),
                              Sub(w) w.Close(),
                              Sub(w) w.Close(),
-                             Sub(w) Answer(w, "Yes"),
-                             Sub(w) w.Close())
+                             Sub(w) Answer(w, "Yes"))
 
             Assert.Equal({"Crear Presupuesto", "Confirmar: Desea Continuar?", "Wellaro", "Error: Hubo un problema", "Confirmar: Desea Continuar?", "Exito: Presupuesto Creado"}, titles)
         End Using
@@ -178,8 +177,7 @@ Public Class BudgetTests
                              Sub(w) Answer(w, "Yes"),
                              Sub(w) w.Close(),
                              Sub(w) w.Close(),
-                             Sub(w) Answer(w, "Yes"),
-                             Sub(w) w.Close())
+                             Sub(w) Answer(w, "Yes"))
 
             Assert.Equal({"Crear Presupuesto", "Confirmar: Desea Continuar?", "Wellaro", "Error: Hubo un problema", "Confirmar: Desea Continuar?", "Informacion: Exito Presupuesto Creado"}, titles)
         End Using
