@@ -1,4 +1,0 @@
-Partial Class frmPresupuesto
-    Inherits System.Windows.Forms.Form
-
-End Class
