@@ -104,15 +104,15 @@ Partial Public Class frmPresupuesto
             objInsertConnection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             objInsertConnection.Open()
             Dim objTransaction As SqlTransaction = objInsertConnection.BeginTransaction()
-            Dim strSQLSummary As String = "INSERT INTO PRESUPUESTOSUMMARY VALUES (" & _
+            Dim strSQL As String = "INSERT INTO PRESUPUESTOSUMMARY VALUES (" & _
                 "'" & CStr(Year(Today)) & CStr(Month(Today)) & "'," & _
                 CDec(Me.txtIngreso.Text) & "," & _
                 CDec(Me.txtPresupuestado.Text) & "," & _
                 CDec(Me.txtRemanente.Text) & ")"
 
 
-            Dim SQLInsertIngreso As New SqlCommand(strSQLSummary, objInsertConnection, objTransaction)
-            SQLInsertIngreso.ExecuteNonQuery()
+            Dim SQLInsertCommand As New SqlCommand(strSQL, objInsertConnection, objTransaction)
+            SQLInsertCommand.ExecuteNonQuery()
 
             ' IDs are assigned by position: the first group box found in pnlPresup is category 12,
             ' and its first text box is subcategory 68. Each text box lowers the subcategory by
@@ -124,15 +124,15 @@ Partial Public Class frmPresupuesto
                 If TypeOf groupbox Is GroupBox Then
                     For Each txtbox In groupbox.controls
                         If TypeOf txtbox Is TextBox Then
-                            strSQLSummary = "INSERT INTO PRESUPUESTODETAIL VALUES (" & _
+                            strSQL = "INSERT INTO PRESUPUESTODETAIL VALUES (" & _
                              "'" & CStr(Year(Today)) & CStr(Month(Today)) & "'," & _
                            CategoriaID & "," & _
                            SubCategoriaID & "," & _
                              "@Presupuestado)"
 
-                            SQLInsertIngreso = New SqlCommand(strSQLSummary, objInsertConnection, objTransaction)
-                            SQLInsertIngreso.Parameters.AddWithValue("@Presupuestado", CDec(txtbox.text))
-                            SQLInsertIngreso.ExecuteNonQuery()
+                            SQLInsertCommand = New SqlCommand(strSQL, objInsertConnection, objTransaction)
+                            SQLInsertCommand.Parameters.AddWithValue("@Presupuestado", CDec(txtbox.text))
+                            SQLInsertCommand.ExecuteNonQuery()
                             SubCategoriaID -= 1
                         End If
                     Next
@@ -142,7 +142,7 @@ Partial Public Class frmPresupuesto
 
             Dim strTotal As String = ""
             For CategoriaID = 1 To 12
-                strSQLSummary = "INSERT INTO PRESUPUESTOSUMMARYCATEGORY VALUES(" & _
+                strSQL = "INSERT INTO PRESUPUESTOSUMMARYCATEGORY VALUES(" & _
                                "'" & CStr(Year(Today)) & CStr(Month(Today)) & "'," & _
                                CategoriaID & ",@Total,@Total)"
 
@@ -159,9 +159,9 @@ Partial Public Class frmPresupuesto
                 If CategoriaID = 10 Then strTotal = Me.txtTarjetaTotal.Text
                 If CategoriaID = 11 Then strTotal = Me.txtEducacionTotal.Text
                 If CategoriaID = 12 Then strTotal = Me.txtPersonalTotal.Text
-                SQLInsertIngreso = New SqlCommand(strSQLSummary, objInsertConnection, objTransaction)
-                SQLInsertIngreso.Parameters.AddWithValue("@Total", CDec(strTotal))
-                SQLInsertIngreso.ExecuteNonQuery()
+                SQLInsertCommand = New SqlCommand(strSQL, objInsertConnection, objTransaction)
+                SQLInsertCommand.Parameters.AddWithValue("@Total", CDec(strTotal))
+                SQLInsertCommand.ExecuteNonQuery()
             Next
             objTransaction.Commit()
 
@@ -187,14 +187,14 @@ Partial Public Class frmPresupuesto
             objUpdateConnection.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             objUpdateConnection.Open()
             Dim objTransaction As SqlTransaction = objUpdateConnection.BeginTransaction()
-            Dim strSQLSummary As String = "UPDATE PRESUPUESTOSUMMARY SET INGRESOMENSUAL =  " & CDec(Me.txtIngreso.Text) & ", " & _
+            Dim strSQL As String = "UPDATE PRESUPUESTOSUMMARY SET INGRESOMENSUAL =  " & CDec(Me.txtIngreso.Text) & ", " & _
                                                                          "PRESUPUESTOTOTAL = " & CDec(Me.txtPresupuestado.Text) & ", " & _
                                                                          "INGRESOREMANENTE = " & CDec(Me.txtRemanente.Text) & " " & _
                                                                          "WHERE MonthYear = '" & CStr(Year(Today)) & CStr(Month(Today)) & "'"
 
 
-            Dim SQLUpdateIngreso As New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
-            SQLUpdateIngreso.ExecuteNonQuery()
+            Dim SQLUpdateCommand As New SqlCommand(strSQL, objUpdateConnection, objTransaction)
+            SQLUpdateCommand.ExecuteNonQuery()
 
             Dim CategoriaID As Integer = 12
             Dim SubCategoriaID As Integer = 68
@@ -209,13 +209,13 @@ Partial Public Class frmPresupuesto
                             ' An UPDATE that matches no row changes nothing and raises no error.
                             ' The values then stay unsaved, even though the success message still
                             ' appears.
-                            strSQLSummary = "UPDATE PRESUPUESTODETAIL SET PRESUPUESTADO =@Presupuestado" & " " & _
+                            strSQL = "UPDATE PRESUPUESTODETAIL SET PRESUPUESTADO =@Presupuestado" & " " & _
                                                                              "WHERE MonthYear = '" & CStr(Year(Today)) & CStr(Month(Today)) & "'" & _
                                                                              " and CategoriaID =" & CategoriaID & _
                                                                              " and subCategoriaID =" & SubCategoriaID
-                            SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
-                            SQLUpdateIngreso.Parameters.AddWithValue("@Presupuestado", CDec(strTextvalue))
-                            SQLUpdateIngreso.ExecuteNonQuery()
+                            SQLUpdateCommand = New SqlCommand(strSQL, objUpdateConnection, objTransaction)
+                            SQLUpdateCommand.Parameters.AddWithValue("@Presupuestado", CDec(strTextvalue))
+                            SQLUpdateCommand.ExecuteNonQuery()
                             SubCategoriaID -= 1
                         End If
                     Next
@@ -227,7 +227,7 @@ Partial Public Class frmPresupuesto
             For CategoriaID = 1 To 12
                 ' Only the budget column is set here. The remainder is recomputed afterwards from
                 ' spending, so this step must run before the recalculation below.
-                strSQLSummary = "UPDATE PRESUPUESTOSUMMARYCATEGORY SET Presupuesto = @Total" & _
+                strSQL = "UPDATE PRESUPUESTOSUMMARYCATEGORY SET Presupuesto = @Total" & _
                                 " WHERE CategoryID = " & CategoriaID & _
                                 " AND MonthYear = '" & CStr(Year(Today)) & CStr(Month(Today)) & "'"
 
@@ -243,14 +243,14 @@ Partial Public Class frmPresupuesto
                 If CategoriaID = 10 Then strTotal = Replace(txtTarjetaTotal.Text, ",", "")
                 If CategoriaID = 11 Then strTotal = Replace(txtEducacionTotal.Text, ",", "")
                 If CategoriaID = 12 Then strTotal = Replace(txtPersonalTotal.Text, ",", "")
-                SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
-                SQLUpdateIngreso.Parameters.AddWithValue("@Total", CDec(strTotal))
-                SQLUpdateIngreso.ExecuteNonQuery()
+                SQLUpdateCommand = New SqlCommand(strSQL, objUpdateConnection, objTransaction)
+                SQLUpdateCommand.Parameters.AddWithValue("@Total", CDec(strTotal))
+                SQLUpdateCommand.ExecuteNonQuery()
             Next
             ' Recomputes each category's remainder for the current month as its budget minus the
             ' sum of its Gastos rows. ISNULL makes a category with no spending keep its full
             ' budget. For example, a budget of 500 with 320 spent gives 180.
-            strSQLSummary = "Update PSC" & _
+            strSQL = "Update PSC" & _
                             " Set PSC.Remanente = PSC.Presupuesto - " & _
                             " IsNULL(Gastos,0) " & _
                             " From PresupuestoSummaryCategory PSC" & _
@@ -261,8 +261,8 @@ Partial Public Class frmPresupuesto
                             " CategoryID ) as STGastos " & _
                             " on  PSC.MonthYear" & vbTab & "= STGastos.MonthYear and PSC.CategoryID = STGastos.CategoryID" & _
                             " Where PSC.MonthYear = '" & CStr(Year(Today)) & CStr(Month(Today)) & "'"
-            SQLUpdateIngreso = New SqlCommand(strSQLSummary, objUpdateConnection, objTransaction)
-            SQLUpdateIngreso.ExecuteNonQuery()
+            SQLUpdateCommand = New SqlCommand(strSQL, objUpdateConnection, objTransaction)
+            SQLUpdateCommand.ExecuteNonQuery()
             objTransaction.Commit()
             MsgBox("Su presupuesto fue actualizado exitosamente", MsgBoxStyle.Information, "Informacion: Exito Presupuesto Creado")
 
@@ -350,7 +350,7 @@ Partial Public Class frmPresupuesto
                     If CategoryNumber = 10 Then Me.txtTarjetaTotal.Text = SqlReader(1).ToString
                     If CategoryNumber = 11 Then Me.txtEducacionTotal.Text = SqlReader(1).ToString
                     If CategoryNumber = 12 Then Me.txtPersonalTotal.Text = SqlReader(1).ToString
-                    CategoryNumber += +1
+                    CategoryNumber += 1
                 Loop
                 SqlReader.Close()
                 ' Currency formatting is applied only after all values are loaded. The save
@@ -387,17 +387,17 @@ Partial Public Class frmPresupuesto
             Dim SqlReader As SqlDataReader = SqlSelectCommand.ExecuteReader
 
 
-            Dim DebitoInsert As Boolean = True
+            Dim SaveBudget As Boolean = True
             ' Only a positive remainder asks for confirmation. A zero or negative remainder goes
             ' straight to saving.
             If CDec(txtRemanente.Text) > 0 Then
                 If MsgBox("El presupuesto remanente debe ser 0.  Desea continuar?", MsgBoxStyle.YesNo, "Confirmar: Desea Continuar?") = MsgBoxResult.No Then
-                    DebitoInsert = False
+                    SaveBudget = False
                     MsgBox("No se grabo la informacion", MsgBoxStyle.Information, "Informacion: No actualizada")
                 End If
             End If
 
-            If DebitoInsert Then
+            If SaveBudget Then
                 ' Any existing detail row for this month means the budget is updated instead of
                 ' inserted.
                 If SqlReader.HasRows Then

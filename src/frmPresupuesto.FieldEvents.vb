@@ -143,7 +143,7 @@ Partial Public Class frmPresupuesto
         txtIngreso.BackColor = Color.Yellow
     End Sub
 
-    Private Sub picExit_Click_1(sender As Object, e As EventArgs) Handles picExit.Click
+    Private Sub picExit_Click(sender As Object, e As EventArgs) Handles picExit.Click
         ' The form closes only on Yes. No leaves every entered value in place.
         If MsgBox("Desea salir del Presupuesto?", MsgBoxStyle.YesNo, "Terminar Presupuesto?") = MsgBoxResult.Yes Then
             Me.Close()
@@ -199,7 +199,7 @@ Partial Public Class frmPresupuesto
     ''' Clicking the picture runs the same code as the button, so both controls open the budget
     ''' under the same income rule.
     ''' </summary>
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles picActualizar.Click
+    Private Sub picActualizar_Click(sender As Object, e As EventArgs) Handles picActualizar.Click
         btnActualizar_Click(sender, e)
     End Sub
 
@@ -219,10 +219,7 @@ Partial Public Class frmPresupuesto
         txtCasaMantenimiento.BackColor = Color.Yellow
     End Sub
 
-    ''' <summary>
-    ''' This handler is wired to txtCasaMuebleria.
-    ''' </summary>
-    Private Sub txtCasaHOA_GotFocus(sender As Object, e As EventArgs) Handles txtCasaMuebleria.GotFocus
+    Private Sub txtCasaMuebleria_GotFocus(sender As Object, e As EventArgs) Handles txtCasaMuebleria.GotFocus
         txtCasaMuebleria.BackColor = Color.Yellow
     End Sub
 
@@ -246,10 +243,7 @@ Partial Public Class frmPresupuesto
         Sum_Casa(txtCasaMantenimiento)
     End Sub
 
-    ''' <summary>
-    ''' This handler is wired to txtCasaMuebleria and sends that box to Sum_Casa.
-    ''' </summary>
-    Private Sub txtCasaHOA_LostFocus(sender As Object, e As EventArgs) Handles txtCasaMuebleria.LostFocus
+    Private Sub txtCasaMuebleria_LostFocus(sender As Object, e As EventArgs) Handles txtCasaMuebleria.LostFocus
         Sum_Casa(txtCasaMuebleria)
     End Sub
 

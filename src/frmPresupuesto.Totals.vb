@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports Google.Apis.Drive.v2
 
 Partial Public Class frmPresupuesto
     Inherits System.Windows.Forms.Form

@@ -1,9 +1,6 @@
-Imports Google.Apis.Drive.v2.Data
-Imports System.Data.Odbc
 Imports System.Drawing
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Threading
-Imports Dropbox.Api.Files
 
 Partial Public Class frmPresupuesto
     Inherits System.Windows.Forms.Form
