@@ -50,7 +50,7 @@ Partial Class frmRegistrarGastos
         Me.txtDescripcion = New System.Windows.Forms.TextBox()
         Me.cbCategoria = New System.Windows.Forms.ComboBox()
         Me.dtFecha = New System.Windows.Forms.DateTimePicker()
-        Me.rbM4 = New System.Windows.Forms.Panel()
+        Me.pnlBottom = New System.Windows.Forms.Panel()
         Me.picLogo = New System.Windows.Forms.PictureBox()
         Me.picExit = New System.Windows.Forms.PictureBox()
         Me.pnlMiddle = New System.Windows.Forms.Panel()
@@ -63,7 +63,7 @@ Partial Class frmRegistrarGastos
         CType(Me.picGastos, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picBorrar, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picRegistro, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.rbM4.SuspendLayout()
+        Me.pnlBottom.SuspendLayout()
         CType(Me.picLogo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picExit, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnlMiddle.SuspendLayout()
@@ -329,16 +329,16 @@ Partial Class frmRegistrarGastos
         Me.dtFecha.TabIndex = 0
         Me.dtFecha.Value = New Date(2022, 8, 21, 0, 0, 0, 0)
         '
-        'rbM4
+        'pnlBottom
         '
-        Me.rbM4.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(22, Byte), Integer), CType(CType(46, Byte), Integer))
-        Me.rbM4.Controls.Add(Me.picLogo)
-        Me.rbM4.Controls.Add(Me.picExit)
-        Me.rbM4.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.rbM4.Location = New System.Drawing.Point(0, 780)
-        Me.rbM4.Name = "rbM4"
-        Me.rbM4.Size = New System.Drawing.Size(1726, 202)
-        Me.rbM4.TabIndex = 1
+        Me.pnlBottom.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(22, Byte), Integer), CType(CType(46, Byte), Integer))
+        Me.pnlBottom.Controls.Add(Me.picLogo)
+        Me.pnlBottom.Controls.Add(Me.picExit)
+        Me.pnlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.pnlBottom.Location = New System.Drawing.Point(0, 780)
+        Me.pnlBottom.Name = "pnlBottom"
+        Me.pnlBottom.Size = New System.Drawing.Size(1726, 202)
+        Me.pnlBottom.TabIndex = 1
         '
         'picLogo
         '
@@ -443,7 +443,7 @@ Partial Class frmRegistrarGastos
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1726, 982)
         Me.Controls.Add(Me.pnlMiddle)
-        Me.Controls.Add(Me.rbM4)
+        Me.Controls.Add(Me.pnlBottom)
         Me.Controls.Add(Me.pnlTop)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmRegistrarGastos"
@@ -455,7 +455,7 @@ Partial Class frmRegistrarGastos
         CType(Me.picGastos, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picBorrar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picRegistro, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.rbM4.ResumeLayout(False)
+        Me.pnlBottom.ResumeLayout(False)
         CType(Me.picLogo, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picExit, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pnlMiddle.ResumeLayout(False)
@@ -468,7 +468,7 @@ Partial Class frmRegistrarGastos
     End Sub
 
     Friend WithEvents pnlTop As Panel
-    Friend WithEvents rbM4 As Panel
+    Friend WithEvents pnlBottom As Panel
     Friend WithEvents pnlMiddle As Panel
     Friend WithEvents dtFecha As DateTimePicker
     Friend WithEvents cbCategoria As ComboBox

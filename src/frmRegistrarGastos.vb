@@ -59,17 +59,14 @@ Public Class frmRegistrarGastos
     Private Sub loadGrid(ByVal SqlCmd As String)
 
         Dim conn As New SqlConnection()
-        Dim SqlStrCmd As String
-
         Try
             conn.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             conn.Open()
 
-            Dim OleDB As New SqlDataAdapter(SqlCmd, conn)
-            Dim sqlBuilder As New SqlCommandBuilder(OleDB)
+            Dim Adapter As New SqlDataAdapter(SqlCmd, conn)
             Dim Dt As New DataTable
 
-            OleDB.Fill(Dt)
+            Adapter.Fill(Dt)
             bindingSourceGrid.DataSource = Dt
 
             ' The grid is bound only when the month has rows. AutoResizeColumn(4) needs vGastosAll
@@ -92,17 +89,15 @@ Public Class frmRegistrarGastos
     Private Sub loadmonths(ByVal sqlcmd As String)
 
         Dim conn As New SqlConnection()
-        Dim SqlStrCmd As String
         Try
 
             conn.ConnectionString = "Data Source=(LocalDB)\MSSQLLocalDB;AttachDbFilename=|DataDirectory|\Presupuesto.mdf;Integrated Security=True"
             conn.Open()
 
-            Dim OleDB As New SqlDataAdapter(sqlcmd, conn)
-            Dim sqlBuilder As New SqlCommandBuilder(OleDB)
+            Dim Adapter As New SqlDataAdapter(sqlcmd, conn)
             Dim Dt As New DataTable
 
-            OleDB.Fill(Dt)
+            Adapter.Fill(Dt)
             bindingSourceGrid.DataSource = Dt
 
             cbMes.DataSource = Dt
@@ -127,11 +122,11 @@ Public Class frmRegistrarGastos
         conn.Open()
 
         Dim sqlCmd As New SqlCommand(sqlstrcmd, conn)
-        Dim OleDB As New SqlDataAdapter(sqlCmd)
+        Dim Adapter As New SqlDataAdapter(sqlCmd)
 
         Dim Dt As New DataTable
 
-        OleDB.Fill(Dt)
+        Adapter.Fill(Dt)
 
         cbCategoria.DataSource = Dt
         cbCategoria.DisplayMember = "Category"
@@ -192,9 +187,9 @@ Public Class frmRegistrarGastos
             ' of the rows loaded into cbCategoria.
             Dim sqlCmd As New SqlCommand(SqlStrCmd, conn)
             sqlCmd.Parameters.AddWithValue("@SubCategory", cbSubCategoria.Text)
-            Dim OleDB2 As New SqlDataAdapter(sqlCmd)
+            Dim Adapter2 As New SqlDataAdapter(sqlCmd)
             Dim Dt2 As New DataTable
-            OleDB2.Fill(Dt2)
+            Adapter2.Fill(Dt2)
             ' If no subcategory matches, this throws and the Catch below shows the error.
             Dim Row As DataRow = Dt2.Rows(0)
 
@@ -230,10 +225,10 @@ Public Class frmRegistrarGastos
             SqlStrCmd = "Select * From vGastosAll Where añomes='" + cbMes.Text + "'"
 
             sqlCmd = New SqlCommand(SqlStrCmd, conn)
-            Dim OleDB As New SqlDataAdapter(sqlCmd)
+            Dim Adapter As New SqlDataAdapter(sqlCmd)
             Dim Dt As New DataTable
 
-            OleDB.Fill(Dt)
+            Adapter.Fill(Dt)
             DataGridView1.DataSource = Dt
 
             ' Moving back to the first category re-runs cbCategoria_SelectedIndexChanged, which
@@ -263,11 +258,10 @@ Public Class frmRegistrarGastos
         Try
             Dim PID As String
 
-            PID = Nothing
             ' Obtain the first Selected cell from the grid,
             ' and extract the cell value from the first column
 
-            Dim dr As DialogResult = New DialogResult
+            Dim dr As DialogResult
 
             ' Column 0 holds PID. With no row selected this throws and ends in the delete-error
             ' message.
@@ -281,7 +275,7 @@ Public Class frmRegistrarGastos
                 conn.Open()
                 Dim sqlstrcmd As String
                 Dim sqlCmd As SqlCommand
-                Dim OleDB As SqlDataAdapter
+                Dim Adapter As SqlDataAdapter
                 Dim Dt As DataTable
 
                 sqlstrcmd = " DELETE FROM GASTOS WHERE PID = @PID"
@@ -301,9 +295,6 @@ Public Class frmRegistrarGastos
                 sqlCmd = New SqlCommand(sqlstrcmd, conn)
                 sqlCmd.ExecuteNonQuery()
 
-                OleDB = New SqlDataAdapter
-                Dt = New DataTable
-
                 DataGridView1.DataSource = Nothing
                 DataGridView1.Refresh()
 
@@ -311,10 +302,10 @@ Public Class frmRegistrarGastos
                 sqlstrcmd = "Select * From vGastosAll Where añomes='" + cbMes.Text + "'"
 
                 sqlCmd = New SqlCommand(sqlstrcmd, conn)
-                OleDB = New SqlDataAdapter(sqlCmd)
+                Adapter = New SqlDataAdapter(sqlCmd)
                 Dt = New DataTable
 
-                OleDB.Fill(Dt)
+                Adapter.Fill(Dt)
                 DataGridView1.DataSource = Dt
                 conn.Close()
 
@@ -337,15 +328,15 @@ Public Class frmRegistrarGastos
             conn.Open()
             Dim sqlstrcmd As String
             Dim sqlCmd As SqlCommand
-            Dim OleDB As SqlDataAdapter
+            Dim Adapter As SqlDataAdapter
             Dim Dt As DataTable
 
             sqlstrcmd = "SELECT ID, SubCategory From SubCategoria Where CATID = " + (cbCategoria.SelectedIndex + 1).ToString
             sqlCmd = New SqlCommand(sqlstrcmd, conn)
-            OleDB = New SqlDataAdapter(sqlCmd)
+            Adapter = New SqlDataAdapter(sqlCmd)
             Dt = New DataTable
 
-            OleDB.Fill(Dt)
+            Adapter.Fill(Dt)
             cbSubCategoria.DataSource = Dt
             cbSubCategoria.DisplayMember = "SubCategory"
             cbSubCategoria.ValueMember = "ID"
@@ -353,10 +344,10 @@ Public Class frmRegistrarGastos
             sqlstrcmd = "SELECT Presupuesto, Remanente From PresupuestoSummaryCategory" &
                 " Where MonthYear = '" & Year(Today) & Month(Today) & "' and CategoryID = " & (cbCategoria.SelectedIndex + 1).ToString
             sqlCmd = New SqlCommand(sqlstrcmd, conn)
-            OleDB = New SqlDataAdapter(sqlCmd)
+            Adapter = New SqlDataAdapter(sqlCmd)
             Dt = New DataTable
 
-            OleDB.Fill(Dt)
+            Adapter.Fill(Dt)
             ' A category with no budget row for this month shows a budget and remainder of zero.
             If Dt.Rows.Count = 0 Then Dt.Rows.Add(0, 0)
             Dim Row As DataRow = Dt.Rows(0)
@@ -408,16 +399,16 @@ Public Class frmRegistrarGastos
             End If
 
             'Ajustar "Gastos de" label
-            Dim MonthName = cbMes.Text
-            Dim MonthLen = MonthName.Length
+            Dim MonthNumber = cbMes.Text
+            Dim MonthLen = MonthNumber.Length
             ' Drops the four-digit year to leave the month. For example, "20243" gives "3" and
             ' "202412" gives "12".
-            MonthName = MonthName.ToString.Substring(4, MonthLen - 4)
+            MonthNumber = MonthNumber.Substring(4, MonthLen - 4)
 
             'Reload the Grid
             loadGrid("select * from vGastosAll Where añomes=" & cbMes.Text)
 
-            lblGastosDe.Text = UpdateLabel(MonthName)
+            lblGastosDe.Text = UpdateLabel(MonthNumber)
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -436,8 +427,8 @@ Public Class frmRegistrarGastos
             Dim CurrRow = DataGridView1.CurrentRow.Index
             .PID = DataGridView1.Item(0, CurrRow).Value.ToString
             .Fecha = DataGridView1.Item(2, CurrRow).Value.ToString
-            .txtCategoria = DataGridView1.Item(3, CurrRow).Value.ToString
-            .txtSubCategoria = DataGridView1.Item(4, CurrRow).Value.ToString
+            .Categoria = DataGridView1.Item(3, CurrRow).Value.ToString
+            .SubCategoria = DataGridView1.Item(4, CurrRow).Value.ToString
             .txtDescripcion.Text = DataGridView1.Item(6, CurrRow).Value.ToString
             .txtCantidad.Text = DataGridView1.Item(5, CurrRow).Value.ToString
 

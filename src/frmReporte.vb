@@ -85,7 +85,6 @@ Public Class frmReporte
 
             Dim da As New SqlDataAdapter(sqlcmd, cn)
             da.SelectCommand.Parameters.AddWithValue("@MonthYear", monthYear)
-            Dim cmdb As New SqlCommandBuilder(da)
             Dim dt As New DataTable()
             da.Fill(dt)
             cn.Close()
@@ -120,15 +119,11 @@ Public Class frmReporte
             cmd.Parameters.AddWithValue("@MonthYear", monthYear)
             dr = cmd.ExecuteReader
 
-            Dim X As Integer = 1
-
-
             ' Clearing first makes a month change replace the slices instead of appending to them.
             Chart1.Series("Gastos").Points.Clear()
 
             While dr.Read
                 Chart1.Series("Gastos").Points.AddXY(dr.Item(0).ToString, CDec(dr.Item(1).ToString))
-                X += 1
             End While
 
             dr.Close()
@@ -181,7 +176,7 @@ Public Class frmReporte
                 ' MonthYear is four year digits followed by the unpadded month, so everything
                 ' after index 4 is the month. For a six-character key, X is 2.
                 Dim X As Integer = cbMes.Text.Length - 4
-                Dim meslargo As String = cbMes.Text.ToString.Substring(4, X)
+                Dim meslargo As String = cbMes.Text.Substring(4, X)
 
                 lblGastosDe.Text = UpdateLabel(CInt(meslargo))
 

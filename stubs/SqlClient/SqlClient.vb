@@ -162,9 +162,4 @@ Namespace Global.System.Data.SqlClient
         End Function
     End Class
 
-    Public Class SqlCommandBuilder
-        Public Sub New(adapter As SqlDataAdapter)
-        End Sub
-    End Class
-
 End Namespace
