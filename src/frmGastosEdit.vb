@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 
 Public Class frmGastosEdit
-    Public txtCategoria As String
-    Public txtSubCategoria As String
+    Public Categoria As String
+    Public SubCategoria As String
     Public PID As String
     Public Fecha As String
     Public Remanente As String
@@ -26,7 +26,7 @@ Public Class frmGastosEdit
         cbCategoria.ValueMember = "ID"
 
 
-        dtFecha.Value() = Today
+        dtFecha.Value = Today
         connection.Close()
     End Sub
 
@@ -105,8 +105,8 @@ Public Class frmGastosEdit
         loadCategories("SELECT ID, Category From Categoria")
         ' Setting the category fires SelectedIndexChanged, which reloads the subcategory list, so
         ' the subcategory must be selected after it.
-        cbCategoria.SelectedIndex = cbCategoria.FindStringExact(txtCategoria)
-        cbSubCategoria.SelectedIndex = cbSubCategoria.FindStringExact(txtSubCategoria)
+        cbCategoria.SelectedIndex = cbCategoria.FindStringExact(Categoria)
+        cbSubCategoria.SelectedIndex = cbSubCategoria.FindStringExact(SubCategoria)
         ' The expense's own date replaces the one loadCategories set.
         dtFecha.Value = CDate(Fecha)
     End Sub
