@@ -8,8 +8,8 @@ Public Class frmGoogleDrive
     Dim service As New DriveService
     Private Sub createservice()
         ' The service account key is read from the executable's folder.
-        Dim APAthJson As String = Application.StartupPath + "\YOUR_SERVICE_ACCOUNT_KEY.JSON"
-        Dim credentials = GoogleCredential.FromFile(APAthJson).CreateScoped(DriveService.Scope.Drive)
+        Dim KeyPath As String = Application.StartupPath + "\YOUR_SERVICE_ACCOUNT_KEY.JSON"
+        Dim credentials = GoogleCredential.FromFile(KeyPath).CreateScoped(DriveService.Scope.Drive)
         service = New DriveService(New BaseClientService.Initializer With {
             .HttpClientInitializer = credentials
             }
@@ -33,14 +33,13 @@ Public Class frmGoogleDrive
             Exit Sub
         End If
 
-        Dim file = request.ResponseBody
         MsgBox("Upload of file (" + vfilepath + ") Finished!!!")
     End Sub
 
     Private Sub btnBrowse_Click(sender As Object, e As EventArgs) Handles btnBrowse.Click
-        Dim MyFile As New OpenFileDialog
-        If MyFile.ShowDialog = DialogResult.OK Then
-            filePath.Text = MyFile.FileName
+        Dim OpenDialog As New OpenFileDialog
+        If OpenDialog.ShowDialog = DialogResult.OK Then
+            filePath.Text = OpenDialog.FileName
         Else
             Exit Sub
         End If
@@ -65,13 +64,11 @@ Public Class frmGoogleDrive
             Dim listRequest As FilesResource.ListRequest = service.Files.List()
             listRequest.Q = "parents in 'YOUR_FOLDER_ID'"
             Dim JsonRes As FileList = Await listRequest.ExecuteAsync()
-            Dim fileCount As Integer
-            fileCount = JsonRes.Items.Count
             ' The trailing backslash stays in the full path, so the prefix check cannot match a
             ' sibling folder such as "images2".
             Dim imagesDir As String = Path.GetFullPath(Application.StartupPath & "\images\")
             For Each file In JsonRes.Items
-                Dim filename = file.Id
+                Dim fileId = file.Id
                 Dim targetPath As String = Path.GetFullPath(imagesDir & file.OriginalFilename)
                 ' Skip any name that resolves outside the images folder (for example "..\x") or
                 ' resolves to the folder itself (an empty name).
@@ -80,8 +77,7 @@ Public Class frmGoogleDrive
                 End If
                 ' FileMode.Create overwrites an existing file with the same name.
                 Using fs = New FileStream(targetPath, FileMode.Create, FileAccess.ReadWrite)
-                    service.Files.Get(filename).Download(fs)
-                    fs.Close()
+                    service.Files.Get(fileId).Download(fs)
                 End Using
             Next
         Catch ex As Exception

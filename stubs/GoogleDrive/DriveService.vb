@@ -65,7 +65,6 @@ Namespace Global.Google.Apis.Drive.v2
         Public Class InsertMediaUpload
             Friend Body As Data.File
             Friend Content As Stream
-            Public Property ResponseBody As Data.File
 
             ' A file with no parents goes to Drive's "root" folder, named by its title (else a new
             ' id). As the real client's, a failure is not thrown but returned in the progress.
@@ -76,7 +75,6 @@ Namespace Global.Google.Apis.Drive.v2
                     Using target = File.Create(Path.Combine(Root, "root", name))
                         Content.CopyTo(target)
                     End Using
-                    ResponseBody = New Data.File With {.Id = "root/" & name, .Title = name, .OriginalFilename = name, .MimeType = Body.MimeType}
                     Return New Progress With {.Status = UploadStatus.Completed, .BytesSent = Content.Length}
                 Catch ex As Exception
                     Return New Progress With {.Status = UploadStatus.Failed, .Exception = ex}
