@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Threading
 Public Class frmMain
     Dim i = 0
-    Dim filedetele As Boolean = True
+    Dim fileDelete As Boolean = True
     Private Sub picExit_Click(sender As Object, e As EventArgs) Handles picExit.Click
         Me.Close()
         Me.Dispose()
@@ -26,17 +26,17 @@ Public Class frmMain
                 Dim fileEntries As String() = IO.Directory.GetFiles(IO.Path.Combine(Application.StartupPath, "images"))
                 ' Process the list of files found in the directory. 
 
-                If filedetele = True Then
+                If fileDelete = True Then
 
 
-                    ' Runs only on the first tick, since filedetele is then set False for the life
+                    ' Runs only on the first tick, since fileDelete is then set False for the life
                     ' of the form.
                     Dim direct() As String = System.IO.Directory.GetFiles(Application.StartupPath & "\images", "*.*", System.IO.SearchOption.TopDirectoryOnly)
 
                     For Each strFichero As String In direct
                         System.IO.File.Delete(strFichero)
                     Next
-                    filedetele = False
+                    fileDelete = False
                 End If
 
                 For Each fileName As String In fileEntries
@@ -119,11 +119,11 @@ Public Class frmMain
             Dim Statement As String
             Statement = "Select * From PresupuestoDetail Where MonthYear = @MonthYear"
 
-            Dim comand1 As New SqlCommand(Statement, dbconex)
+            Dim sqlCmd As New SqlCommand(Statement, dbconex)
             ' The key is year then month with no zero padding, so month 3 ends in "3" and month 11
             ' in "11". Stored rows must use the same form.
-            comand1.Parameters.AddWithValue("@MonthYear", CStr(Year(Today)) & CStr(Month(Today)))
-            Dim reader As SqlDataReader = comand1.ExecuteReader
+            sqlCmd.Parameters.AddWithValue("@MonthYear", CStr(Year(Today)) & CStr(Month(Today)))
+            Dim reader As SqlDataReader = sqlCmd.ExecuteReader
             If reader.HasRows = True Then
                 reader.Close()
                 frmRegistrarGastos.ShowDialog()
@@ -148,9 +148,9 @@ Public Class frmMain
             dbconex.Open()
             Dim Statement As String
             Statement = "SELECT * From PresupuestoDetail Where MonthYear = @MonthYear"
-            Dim comand1 As New SqlCommand(Statement, dbconex)
-            comand1.Parameters.AddWithValue("@MonthYear", CStr(Year(Today)) & CStr(Month(Today)))
-            Dim reader As SqlDataReader = comand1.ExecuteReader
+            Dim sqlCmd As New SqlCommand(Statement, dbconex)
+            sqlCmd.Parameters.AddWithValue("@MonthYear", CStr(Year(Today)) & CStr(Month(Today)))
+            Dim reader As SqlDataReader = sqlCmd.ExecuteReader
             If reader.HasRows = True Then
                 reader.Close()
                 frmReporte.ShowDialog()
