@@ -17,12 +17,12 @@ Public Class frmRegistrarGastos
     ''' <summary>
     ''' Values outside 1 to 12 keep the generic "Gastos del mes" text.
     ''' </summary>
-    Private Function UpdateLabel(YearMonth As Integer) As String
+    Private Function UpdateLabel(MonthNumber As Integer) As String
 
         Dim rtnMonth As String = "Gastos del mes"
         Try
 
-            Select Case YearMonth
+            Select Case MonthNumber
                 Case 1
                     rtnMonth = "Gastos de Enero"
                 Case 2

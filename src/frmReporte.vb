@@ -134,11 +134,11 @@ Public Class frmReporte
     End Sub
 
 
-    Private Function UpdateLabel(YearMonth As Integer) As String
+    Private Function UpdateLabel(MonthNumber As Integer) As String
         ' Any value outside 1 to 12 keeps this generic title.
         Dim rtn As String = "Gastos del mes"
         Try
-            Select Case YearMonth
+            Select Case MonthNumber
                 Case 1
                     rtn = "Gastos de Enero"
                 Case 2
