@@ -17,6 +17,9 @@ Public Class DriveTests
             screen.Show()
             Run(Sub() screen.btnBrowse.PerformClick(),
                 Sub(picker)
+                    ' Mono's file view makes thumbnails of its folder's images on a thread that waits for this
+                    ' one, and a dialog closed before it ends never returns: let it settle, as a user would.
+                    WaitFor(Function() False, 1)
                     Descendants(picker).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = chosen
                     Descendants(picker).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                 End Sub)
